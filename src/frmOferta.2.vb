@@ -9,51 +9,6 @@ Imports Oferty.modAutoUpdate
 Partial Public Class frmOferta
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lvwSpis As System.Windows.Forms.ListView
-    Friend WithEvents lblSprzedazNetto As System.Windows.Forms.Label
-    Friend WithEvents lblZakupNetto As System.Windows.Forms.Label
-    Friend WithEvents txtUwagi As System.Windows.Forms.TextBox
-    Friend WithEvents txtNazwisko As System.Windows.Forms.TextBox
-    Friend WithEvents txtImie As System.Windows.Forms.TextBox
-    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
-    Friend WithEvents txtFirma As System.Windows.Forms.TextBox
-    Friend WithEvents txtTelefon As System.Windows.Forms.MaskedTextBox
-    Friend WithEvents dtpData As System.Windows.Forms.DateTimePicker
-    Friend WithEvents chkAlarm As System.Windows.Forms.CheckBox
-    Friend WithEvents lblSprzedazNettoPoRabacie As System.Windows.Forms.Label
-    Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents rtbEmail As System.Windows.Forms.RichTextBox
-    Friend WithEvents lblOpisRabatu As System.Windows.Forms.Label
-    Friend WithEvents txtRabatNew As System.Windows.Forms.TextBox
-    Friend WithEvents cmdRabatKwotowy As System.Windows.Forms.Button
-    Friend WithEvents cmdRabatProcentowy As System.Windows.Forms.Button
-    Friend WithEvents cmdRabatWgSumyCalosci As System.Windows.Forms.Button
-    Friend WithEvents cmdBezRabatu As System.Windows.Forms.Button
-    Friend WithEvents VisualStyler1 As SkinSoft.VisualStyler.VisualStyler
-    Friend WithEvents chkKopiaDoMnie As System.Windows.Forms.CheckBox
-    Friend WithEvents grpStatusy As System.Windows.Forms.GroupBox
-    Friend WithEvents cmdStatusBiezacy As System.Windows.Forms.Button
-    Friend WithEvents cmdStatusOdmowa As System.Windows.Forms.Button
-    Friend WithEvents cmdStatusZrealizowanaInna As System.Windows.Forms.Button
-    Friend WithEvents cmdStatusZrealizowane As System.Windows.Forms.Button
-    Friend WithEvents cmdStatusZamowionewXR As System.Windows.Forms.Button
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents lblProcent As System.Windows.Forms.Label
-    Friend WithEvents trkPrawdopodobienstwo As System.Windows.Forms.TrackBar
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents cmdWyzej As System.Windows.Forms.Button
-    Friend WithEvents cmdNizej As System.Windows.Forms.Button
-    Friend WithEvents lblProcentRabatu As System.Windows.Forms.Label
-    Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents chkDolaczKartyKatalogowe As System.Windows.Forms.CheckBox
-    Friend WithEvents tmrZaciagnijPlik As System.Windows.Forms.Timer
-
-    Private CzyToNowaOferta As Boolean
-
     Private Sub cmdZamknij_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZamknij.Click
         Me.Close()
     End Sub

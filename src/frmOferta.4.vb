@@ -2,6 +2,14 @@ Imports System.Security.Cryptography
 Partial Public Class frmOferta
     Inherits System.Windows.Forms.Form
 
+    ' The discount modes kept in txtRabatNew.Tag and jakirabat; PrzekolorujPrzyciski reads them as 1 to 4.
+    Private Enum Rabat
+        Zadnego = 1
+        WgSumyCalosci = 2
+        Procentowy = 3
+        Kwotowy = 4
+    End Enum
+
     Private Sub cmdDodajTowar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDodajTowar.Click
         Dim Ilosc As Double
         Dim Rabat As Double

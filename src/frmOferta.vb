@@ -1,5 +1,5 @@
 Imports SkinSoft.VisualStyler
-Imports Interop.AddEmailLib
+Imports AddEmailLib
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmOferta

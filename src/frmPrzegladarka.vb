@@ -46,7 +46,7 @@ Public Class frmPrzegladarka
         Dim KodHTML, ZK, CZ As String
         Dim Licznik As Integer
 
-        KodHTML = OdczytajzPliku("c:\pelverex_oferty\pictures\raport_ofert.htm")
+        KodHTML = OdczytajzPliku("c:/PelveRex_oferty/pictures/raport_ofert.htm")
 
         'Żądanie pierwszej tabeli ofert
         Dim Szablon, AlternatywnySzablon, FrSzabH, FrSzabT As String

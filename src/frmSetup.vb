@@ -186,7 +186,7 @@ Public Class frmSetup
         sql = "UPDATE setup SET SPAMnadawcamaila='" & TekstSQL(txtNazwaNadawcySPAM.Text) & "',SPAMmail_password='" & TekstSQL(txtMailHasloSPAM.Text) & "',SPAMmail_user='" & TekstSQL(txtEmailSPAM.Text) & "',SPAMserwerSMTP='" & TekstSQL(txtSerwerSMTPSPAM.Text) & "',SPAMport=" & Val(txtPortSPAM.Text)
         WykonajSQL(sql) : WczytajSetup()
         Dim Tresc, wynik As String
-        Tresc = OdczytajzPliku("c:\pelverex_oferty\pictures\mail_testowy.htm")
+        Tresc = OdczytajzPliku("c:/PelveRex_oferty/pictures/mail_testowy.htm")
         wynik = WyslijMaila(Tresc, "Testowy mail REKLAMOWY z systemu ofertowania PelveRex.pl", DaneFirmy.SPAMEmail, DaneFirmy.SPAMEmail, DaneFirmy.SPAMNadawcaMaila, DaneFirmy.SPAMHasloMaila, DaneFirmy.SPAMSerwerSMTP, DaneFirmy.SPAMPort, False, False, "")
         If wynik = "ok" Then
             MsgBox("Mail wyslany prawidlowo na adres " & DaneFirmy.SPAMEmail, MsgBoxStyle.OkOnly, "Potwierdzenie")
@@ -208,7 +208,7 @@ Public Class frmSetup
         WykonajSQL(sql) : WczytajSetup()
         Dim Tresc, wynik As String
         Dim SSL, AUTH As Boolean
-        Tresc = OdczytajzPliku("c:\pelverex_oferty\pictures\mail_testowy.htm")
+        Tresc = OdczytajzPliku("c:/PelveRex_oferty/pictures/mail_testowy.htm")
         wynik = WyslijMaila(Tresc, "Mail testowy z systemu ofertowania PelveRex.pl", DaneFirmy.Email, DaneFirmy.Email, DaneFirmy.NadawcaMaila, DaneFirmy.HasloMaila, DaneFirmy.SerwerSMTP, DaneFirmy.Port, SSL, AUTH, "")
         rtb.Text = wynik
 

@@ -5,9 +5,9 @@ Public Class frmStarter
         Dim CzyPierwszeUruchomienie As Boolean
 
         Dim sciezkaDoConfig As String
-        sciezkaDoConfig = Application.StartupPath & "\config.ini"
+        sciezkaDoConfig = Application.StartupPath & "/config.ini"
 
-        PublicznyKatalogGlowny = "c:\PelveRex_oferty"
+        PublicznyKatalogGlowny = "c:/PelveRex_oferty"
 
         If Len(Dir$(sciezkaDoConfig, vbNormal)) = 0 Then
 
@@ -17,30 +17,30 @@ Public Class frmStarter
 
         ' The template database is copied only when no copy exists, so existing data is never
         ' overwritten.
-        If Len(Dir$("c:\PelveRex_oferty\baza.mdb", vbNormal)) = 0 Then
-            FileCopy(Application.StartupPath & "\baza.mdb", "c:\PelveRex_oferty\baza.mdb")
+        If Len(Dir$("c:/PelveRex_oferty/baza.mdb", vbNormal)) = 0 Then
+            FileCopy(Application.StartupPath & "/baza.mdb", "c:/PelveRex_oferty/baza.mdb")
         End If
 
         ' zapisuje plik konfiguracyjny
         ZapiszDoPliku(PublicznyKatalogGlowny, sciezkaDoConfig)
 
-        PublicznyKatalogZdjec = PublicznyKatalogGlowny & "\pictures"
+        PublicznyKatalogZdjec = PublicznyKatalogGlowny & "/pictures"
         If Len(Dir$(PublicznyKatalogZdjec, vbDirectory)) = 0 Then MkDir(PublicznyKatalogZdjec)
-        ' The trailing backslash is added only after the folder check, so callers can append file
+        ' The trailing slash is added only after the folder check, so callers can append file
         ' names directly.
-        PublicznyKatalogZdjec = PublicznyKatalogZdjec & "\"
+        PublicznyKatalogZdjec = PublicznyKatalogZdjec & "/"
 
-        PublicznyKatalogKart = PublicznyKatalogGlowny & "\sheets"
+        PublicznyKatalogKart = PublicznyKatalogGlowny & "/sheets"
         If Len(Dir$(PublicznyKatalogKart, vbDirectory)) = 0 Then MkDir(PublicznyKatalogKart)
-        PublicznyKatalogKart = PublicznyKatalogKart & "\"
+        PublicznyKatalogKart = PublicznyKatalogKart & "/"
 
-        PublicznyKatalogBanerow = PublicznyKatalogGlowny & "\banners"
+        PublicznyKatalogBanerow = PublicznyKatalogGlowny & "/banners"
         If Len(Dir$(PublicznyKatalogBanerow, vbDirectory)) = 0 Then MkDir(PublicznyKatalogBanerow)
-        PublicznyKatalogBanerow = PublicznyKatalogBanerow & "\"
+        PublicznyKatalogBanerow = PublicznyKatalogBanerow & "/"
 
         ' The flag set above is replaced here: first run is decided by the config in the data
         ' folder, which is created holding "0" the first time.
-        Dim sciezkaDoConfig2 As String = "c:\PelveRex_oferty\config.ini"
+        Dim sciezkaDoConfig2 As String = "c:/PelveRex_oferty/config.ini"
         ' sprawdza czy w katalogu istnieje plik konfiguracyjny baza
         If Len(Dir$(sciezkaDoConfig2, vbNormal)) = 0 Then
             ' jesli nie to plikjest zapisywany

@@ -38,14 +38,14 @@ Module modBaza
         Dim Kategoria As String
     End Structure
     ''' <summary>
-    ''' Adds a column through its own OLE DB connection; returns an empty string on success,
+    ''' Adds a column through its own database connection; returns an empty string on success,
     ''' otherwise the error message.
     ''' </summary>
     Function DodajPole(Tabela As String, Pole As String, Typ As String) As String
 
-        Dim dbConnection As New OleDbConnection
+        Dim dbConnection As New ADODB.Connection
 
-        Dim Sciezka = PublicznyKatalogGlowny + "\baza.mdb"
+        Dim Sciezka = PublicznyKatalogGlowny + "/baza.mdb"
         Dim Txt As String = ""
 
         dbConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0 ;Data Source=" & Sciezka _
@@ -54,11 +54,9 @@ Module modBaza
         dbConnection.Open()
         Dim cmd As String = "ALTER TABLE " & Tabela & " ADD COLUMN " & Pole & " " & Typ
 
-        Dim CommandSQL As New OleDbCommand(cmd, dbConnection)
         Try
 
-            CommandSQL.ExecuteNonQuery()
-            CommandSQL.Dispose()
+            dbConnection.Execute(cmd)
             dbConnection.Close()
         Catch ex As Exception
             Txt = ex.Message
@@ -75,7 +73,7 @@ Module modBaza
 
         A = DodajPole("setup", "wersja_bazy", "INTEGER")
         A = DodajPole("setup", "sortowanie_towarow", "INTEGER")
-        A = DodajPole("setup", "emailPelveRexPL", "TEXT(50)")
+        A = DodajPole("setup", "emailXRplusPL", "TEXT(50)")
         A = DodajPole("setup", "offline", "INTEGER")
         A = DodajPole("setup", "zdjecia", "INTEGER")
         A = DodajPole("setup", "karty", "INTEGER")
@@ -84,7 +82,7 @@ Module modBaza
     Public Sub PolaczzBaza()
         Dim BazaSciezka As String
         ZmienBazeDanych()
-        BazaSciezka = PublicznyKatalogGlowny + "\baza.mdb"
+        BazaSciezka = PublicznyKatalogGlowny + "/baza.mdb"
         ' Without the database file the program shows a message and ends.
         If Len(Dir$(BazaSciezka)) = 0 Then
             MsgBox("Brak pliku bazy danych")

@@ -68,9 +68,9 @@ Module modMain
         Dim SPAMNadawcaMaila As String
         Dim SPAMSprawdzoneParametryMaila As Byte
         Dim SPAMSSL As Boolean
-        Dim HasloDoXRplusPL As String
-        Dim NumerXRPlus As Integer
-        Dim EmailDoXRPlus As String
+        Dim HasloDoPelveRexPL As String
+        Dim NumerPelveRex As Integer
+        Dim EmailDoPelveRex As String
         Dim Zdjecia As Integer
         Dim Karty As Integer
         Dim Towary As Integer
@@ -181,16 +181,16 @@ Module modMain
         ' later call does not write it again. The UPDATE has no WHERE, so it sets every row of
         ' setup. Single quotes are doubled to keep the SQL literals closed.
         If Len(DziewiczeDane.Email & DziewiczeDane.Telefon & DziewiczeDane.Imie & DziewiczeDane.Nazwisko & DziewiczeDane.Nazwa) > 0 Then
-            Tekst = "UPDATE setup SET numerXR=" & Val(DziewiczeDane.NumerXRPlus) & ",emailXRplusPL='" & Replace(DziewiczeDane.EmailDoXRPlus, "'", "''") & "',hasloXRplusPL='" & Replace(DziewiczeDane.HasloDoXRplusPL, "'", "''") & "',mail_user='" & Replace(DziewiczeDane.Email, "'", "''") & "',telefon='" & Replace(DziewiczeDane.Telefon, "'", "''") & "',imie='" & Replace(DziewiczeDane.Imie, "'", "''") & "',nazwisko='" & Replace(DziewiczeDane.Nazwisko, "'", "''") & "',firma='" & Replace(DziewiczeDane.Nazwa, "'", "''") & "'"
+            Tekst = "UPDATE setup SET numerXR=" & Val(DziewiczeDane.NumerPelveRex) & ",emailXRplusPL='" & Replace(DziewiczeDane.EmailDoPelveRex, "'", "''") & "',hasloXRplusPL='" & Replace(DziewiczeDane.HasloDoPelveRexPL, "'", "''") & "',mail_user='" & Replace(DziewiczeDane.Email, "'", "''") & "',telefon='" & Replace(DziewiczeDane.Telefon, "'", "''") & "',imie='" & Replace(DziewiczeDane.Imie, "'", "''") & "',nazwisko='" & Replace(DziewiczeDane.Nazwisko, "'", "''") & "',firma='" & Replace(DziewiczeDane.Nazwa, "'", "''") & "'"
             WykonajSQL(Tekst)
             DziewiczeDane.Email = ""
             DziewiczeDane.Imie = ""
             DziewiczeDane.Nazwisko = ""
             DziewiczeDane.Nazwa = ""
             DziewiczeDane.Telefon = ""
-            DziewiczeDane.HasloDoXRplusPL = ""
-            DziewiczeDane.EmailDoXRPlus = ""
-            DziewiczeDane.NumerXRPlus = 0
+            DziewiczeDane.HasloDoPelveRexPL = ""
+            DziewiczeDane.EmailDoPelveRex = ""
+            DziewiczeDane.NumerPelveRex = 0
         End If
 
         ' Fields are read from the current row of setup. ToString and Val turn a NULL or empty
@@ -199,9 +199,9 @@ Module modMain
         DaneFirmy.Nazwa = RS.Fields("firma").Value.ToString
         DaneFirmy.Zdjecia = CInt(Val(RS.Fields("zdjecia").Value.ToString))
         DaneFirmy.Karty = CInt(Val(RS.Fields("karty").Value.ToString))
-        DaneFirmy.NumerXRPlus = CInt(Val(RS.Fields("numerXR").Value.ToString))
-        DaneFirmy.EmailDoXRPlus = RS.Fields("emailXRplusPL").Value.ToString
-        DaneFirmy.HasloDoXRplusPL = RS.Fields("hasloXRplusPL").Value.ToString
+        DaneFirmy.NumerPelveRex = CInt(Val(RS.Fields("numerXR").Value.ToString))
+        DaneFirmy.EmailDoPelveRex = RS.Fields("emailXRplusPL").Value.ToString
+        DaneFirmy.HasloDoPelveRexPL = RS.Fields("hasloXRplusPL").Value.ToString
         ' The three local update dates are kept only together. If the goods date is empty, the
         ' category and picture dates are cleared too, whatever the table holds.
         If Len(RS.Fields("aktualizacja_towary").Value.ToString) = 0 Then
@@ -261,8 +261,8 @@ Module modMain
         ' is updated, and DaneFirmy.Zdjecia and Karty keep the values read above until the next
         ' load.
         If DaneFirmy.Zdjecia < 400 Then
-            Pliki = My.Computer.FileSystem.GetFiles("c:\XRplus_oferty\pictures")
-            PlikiSheets = My.Computer.FileSystem.GetFiles("c:\XRplus_oferty\sheets")
+            Pliki = My.Computer.FileSystem.GetFiles("c:/PelveRex_oferty/pictures")
+            PlikiSheets = My.Computer.FileSystem.GetFiles("c:/PelveRex_oferty/sheets")
             Tekst = "UPDATE setup SET zdjecia=" & TrimStr(Pliki.Count) & ",karty=" & TrimStr(PlikiSheets.Count)
             WykonajSQL(Tekst)
         End If

@@ -150,7 +150,7 @@ Public Class frmTowary
         Towar.OpisSkrot = RS.Fields("opisskrocony").Value.ToString
         Towar.Symbol = RS.Fields("symbol").Value.ToString
         Towar.Zdjecie = PublicznyKatalogZdjec & Towar.Symbol & ".jpg"
-        Towar.Specyfikacja = RS.Fields("opisskrocony").Value.ToString
+        Towar.Specyfikacja = RS.Fields("specyfikacja").Value.ToString
         Towar.KartaKatalogowa = PublicznyKatalogKart & Towar.Symbol & ".jpg"
         Towar.Kategoria = RS.Fields("grupa").Value.ToString
 

@@ -69,6 +69,30 @@ Public Module Pomocnik
         Next
     End Sub
 
+    ''' <summary>
+    ''' The seller's account as the first-run login leaves it in setup, with a client number of
+    ''' this test's own, so that its rows on the offer server are told apart.
+    ''' </summary>
+    Public Function Zaloguj() As Integer
+        Dim Numer As Integer = New Random().Next(10000, 99999)
+        WykonajSQL("UPDATE setup SET numerXR=" & Numer & ",mail_user='jan.kowalski@firma.test',imie='Jan',nazwisko='Kowalski',firma='Kowalski Monitoring',telefon='600100200'")
+        WczytajSetup()
+        Return Numer
+    End Function
+
+    ''' <summary>An offer written in the local database as frmOferta writes it.</summary>
+    Public Sub DodajOferte(ByVal Numer As Integer, ByVal Firma As String, ByVal Status As Integer, ByVal Data As String, ByVal Uwagi As String, ByVal ParamArray Pozycje()() As Double)
+        Dim Zakup, Sprzedaz As Double
+        For Each p() As Double In Pozycje
+            WykonajSQL("INSERT INTO oferty_detale (numer,towar,ilosc,cenazakupu,cenasprzedazy) VALUES (" & Numer & "," & p(0) & "," & p(1) & "," & NaKropke(p(2)) & "," & NaKropke(p(3)) & ")")
+            Zakup += p(1) * p(2)
+            Sprzedaz += p(1) * p(3)
+        Next
+        WykonajSQL("INSERT INTO oferty_spis (status,numer,data_sporzadzenia,firma,imie,nazwisko,email,telefon,uwagi,alarm,data_alarmu,wartosc,porabacie,zakup,jakirabat,prawdopodobienstwo) VALUES (" &
+                   Status & "," & Numer & ",#" & Data & "#,'" & Firma & "','Ewa','Nowak','biuro@klient.pl','500600700','" & Uwagi & "',1,#" & Data & "#," & NaKropke(Sprzedaz) & "," & NaKropke(Sprzedaz) & "," & NaKropke(Zakup) & ",1," & (Numer * 10 Mod 100) & ")")
+        WykonajSQL("UPDATE setup SET ostatnia_oferta=" & Numer)
+    End Sub
+
     ''' <summary>One row of the local database, read through modBaza.</summary>
     Public Function Wartosc(ByVal Sql As String, ByVal Pole As String) As Object
         OtworzRSwew(Sql)
@@ -87,6 +111,18 @@ Public Module Pomocnik
     ''' <summary>Raises a control's protected event method, as the user's action would.</summary>
     Public Sub Zdarzenie(ByVal Kontrolka As Control, ByVal Metoda As String, Optional ByVal Argument As EventArgs = Nothing)
         Kontrolka.GetType().GetMethod(Metoda, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Kontrolka, {If(Argument, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Clicks a button as the user does: the button takes the focus first.</summary>
+    Public Sub Kliknij(ByVal Przycisk As Button)
+        Przycisk.Focus()
+        Przycisk.PerformClick()
+    End Sub
+
+    ''' <summary>Ticks or clears a check box as the user does, the box taking the focus.</summary>
+    Public Sub Zaznacz(ByVal Pole As CheckBox, ByVal Stan As Boolean)
+        Pole.Focus()
+        Pole.Checked = Stan
     End Sub
 
     ''' <summary>Types into a text box as the user does: it gets the focus, then its text.</summary>

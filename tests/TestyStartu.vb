@@ -9,14 +9,14 @@ Public Class TestyStartu
                       Dim K As New Kierowca
                       K.Gdy(Of frmHaslo)(Sub(f)
                                              Wpisz(f.txtHaslo, "zle")
-                                             f.cmdZaloguj.PerformClick()
+                                             Kliknij(f.cmdZaloguj)
                                              Assert.True(f.lblNiepoprawneHaslo.Visible)
                                              Wpisz(f.txtHaslo, "sekret")
-                                             f.cmdZaloguj.PerformClick()
+                                             Kliknij(f.cmdZaloguj)
                                          End Sub)
                       K.Gdy(Of frmMain)(Sub(f)
                                             OknoGlowne = True
-                                            f.cmdZamknij.PerformClick()
+                                            Kliknij(f.cmdZamknij)
                                         End Sub)
                       Okna.frmHaslo.ShowDialog()
                       K.Zatrzymaj()

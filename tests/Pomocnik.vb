@@ -20,19 +20,39 @@ Public Module Pomocnik
         End Get
     End Property
 
-    ''' <summary>Runs Cialo on a new STA thread and rethrows what it throws.</summary>
+    Private ReadOnly Kolejka As New Concurrent.BlockingCollection(Of Action)
+    Private WatekUI As Thread
+
+    ''' <summary>
+    ''' Runs Cialo on the tests' one UI thread and rethrows what it throws. One thread serves all
+    ''' tests, as in the program: Mono's WinForms hands asynchronous results to the first UI thread.
+    ''' The program's default form instances are made anew for each test.
+    ''' </summary>
     Public Sub NaWatkuUI(ByVal Cialo As Action)
+        If WatekUI Is Nothing Then
+            WatekUI = New Thread(Sub()
+                                     For Each Zadanie As Action In Kolejka.GetConsumingEnumerable()
+                                         Zadanie()
+                                     Next
+                                 End Sub) With {.IsBackground = True}
+            WatekUI.SetApartmentState(ApartmentState.STA)
+            WatekUI.Start()
+        End If
         Dim Blad As ExceptionDispatchInfo = Nothing
-        Dim Watek As New Thread(Sub()
-                                    Try
-                                        Cialo()
-                                    Catch ex As Exception
-                                        Blad = ExceptionDispatchInfo.Capture(ex)
-                                    End Try
-                                End Sub)
-        Watek.SetApartmentState(ApartmentState.STA)
-        Watek.Start()
-        If Not Watek.Join(TimeSpan.FromMinutes(4)) Then Throw New TimeoutException("Test trwał ponad 4 minuty")
+        Dim Gotowe As New ManualResetEventSlim()
+        Kolejka.Add(Sub()
+                        Try
+                            For Each Okno As PropertyInfo In GetType(Oferty.My.MyProject.MyForms).GetProperties()
+                                If GetType(Form).IsAssignableFrom(Okno.PropertyType) Then Okno.SetValue(Okna, Nothing)
+                            Next
+                            Cialo()
+                        Catch ex As Exception
+                            Blad = ExceptionDispatchInfo.Capture(ex)
+                        Finally
+                            Gotowe.Set()
+                        End Try
+                    End Sub)
+        If Not Gotowe.Wait(TimeSpan.FromMinutes(4)) Then Throw New TimeoutException("Test trwał ponad 4 minuty")
         If Blad IsNot Nothing Then Blad.Throw()
     End Sub
 
@@ -57,6 +77,7 @@ Public Module Pomocnik
         KolorGot = Drawing.Color.Yellow
         KolorLost = Drawing.Color.White
         Baner = Nothing
+        PublicznyPlikSzablonu = ""
         PolaczzBaza()
         Return Katalog
     End Function
@@ -156,6 +177,11 @@ Public Class Kierowca
 
     Public Sub Gdy(Of T As Form)(ByVal Akcja As Action(Of T))
         Kroki.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) TypeOf f Is T, Sub(f) Akcja(DirectCast(f, T))))
+    End Sub
+
+    ''' <summary>Waits until a window of type T is on top and Warunek holds for it.</summary>
+    Public Sub Gdy(Of T As Form)(ByVal Warunek As Func(Of T, Boolean), ByVal Akcja As Action(Of T))
+        Kroki.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) TypeOf f Is T AndAlso Warunek(DirectCast(f, T)), Sub(f) Akcja(DirectCast(f, T))))
     End Sub
 
     ''' <summary>Answers the next message box; its text goes to Komunikaty.</summary>

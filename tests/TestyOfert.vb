@@ -213,4 +213,131 @@ Public Class TestyOfert
                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PodgladOfertyBudujeStroneZSzablonu()
+        NaWatkuUI(Sub()
+                      NowyKatalog()
+                      PobierzDane()
+                      Zaloguj()
+                      DodajOferte(5, "Hotel", 0, "11/02/2026", "", {102, 2, 380, 499})
+                      PublicznyNumerOferty = 5
+                      Dim K As New Kierowca
+                      K.Gdy(Of frmOferta)(Function(f) PublicznyPlikSzablonu <> "", Sub(f) Kliknij(f.cmdPodgląd))
+                      K.Gdy(Of frmPrzegladarka)(Function(f) f.rtb.Text.Contains("</html>"), Sub(f) Kliknij(f.cmdZamknij))
+                      K.Gdy(Of frmOferta)(Sub(f) Kliknij(f.cmdZamknij))
+                      Okna.frmOferta.ShowDialog()
+                      K.Zatrzymaj()
+                      Dim Strona As String = File.ReadAllText(PublicznyKatalogZdjec & "a.htm")
+                      Assert.Contains("Oferta nr 5", Strona)
+                      Assert.Contains("Oferta dla:<br>Hotel", Strona)
+                      Assert.Contains("<b>KIP-400</b><br>Rozdzielczość<b>4 Mpx</b>", Strona)
+                      Assert.Contains("Razem netto: " & Formatuj(998), Strona)
+                      Assert.Contains("rabatNOVisible", Strona)
+                      Assert.Contains("jan.kowalski@firma.test", Strona)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OfertaMailemZKartamiKatalogowymiIKopiaDoSprzedawcy()
+        NaWatkuUI(Sub()
+                      Using Poczta As New SerwerSMTP
+                          NowyKatalog()
+                          PobierzDane()
+                          Zaloguj()
+                          WykonajSQL("UPDATE setup SET serwerSMTP='127.0.0.1',port=" & Poczta.Port & ",nadawcamaila='Jan Kowalski',sprawdzone_parametry_maila=1")
+                          WczytajSetup()
+                          DodajOferte(6, "Hotel", 0, "11/02/2026", "", {101, 2, 240, 320}, {106, 1, 890, 1190})
+                          PublicznyNumerOferty = 6
+                          Dim K As New Kierowca
+                          K.Gdy(Of frmOferta)(Function(f) PublicznyPlikSzablonu <> "",
+                                              Sub(f)
+                                                  Wpisz(f.txtEmail, "recepcja@hotel.pl")
+                                                  Zaznacz(f.chkKopiaDoMnie, True)
+                                                  Kliknij(f.cmdWyslijMail)
+                                                  Assert.Equal("Mail wysłany", f.cmdWyslijMail.Text)
+                                                  Assert.Equal("1", f.lblIleMaili.Text)
+                                                  Kliknij(f.cmdZamknij)
+                                              End Sub)
+                          Okna.frmOferta.ShowDialog()
+                          K.Zatrzymaj()
+                          Assert.Equal(2, Poczta.Wiadomosci.Count)
+                          Dim DoKlienta As String = Poczta.Wiadomosci(0)
+                          Assert.Contains("To: recepcja@hotel.pl", DoKlienta)
+                          Assert.Contains("Subject: Oferta na system monitoringu nr 6", DoKlienta)
+                          Assert.Contains("KIP-200.jpg", DoKlienta)
+                          Assert.DoesNotContain("REJ-16.jpg", DoKlienta)
+                          Assert.Contains("text/html", DoKlienta)
+                          Assert.Contains("To: jan.kowalski@firma.test", Poczta.Wiadomosci(1))
+                          Assert.DoesNotContain("KIP-200.jpg", Poczta.Wiadomosci(1))
+                          Assert.Equal(1L, CLng(Wartosc("SELECT * FROM oferty_spis WHERE numer=6", "wyslanych_maili")))
+                          Assert.Equal(Date.Today, CDate(RSwew.Fields("data_maila").Value))
+                      End Using
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Ordering posts the order page with the seller's remarks and marks the offer ordered; an
+    ''' order cancelled in the remarks window posts nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub ZamowienieWysylaStroneZamowieniaIOznaczaOferte()
+        NaWatkuUI(Sub()
+                      NowyKatalog()
+                      PobierzDane()
+                      Zaloguj()
+                      DodajOferte(7, "Hotel", 0, "11/02/2026", "", {101, 2, 240, 320})
+                      Dim Przed As Integer = OdebraneWWW().Length
+                      Dim K As New Kierowca
+                      K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamowwPelveRex))
+                      K.GdyKomunikat(DialogResult.Yes)
+                      K.Gdy(Of frmUwagiDoZamowienia)(Sub(f)
+                                                         Wpisz(f.rtbUwagi, "Proszę o szybką dostawę")
+                                                         Kliknij(f.cmdWyslij)
+                                                     End Sub)
+                      K.GdyKomunikat()
+                      K.Gdy(Of frmMain)(Sub(f)
+                                            Assert.Equal(1L, CLng(Wartosc("SELECT status FROM oferty_spis WHERE numer=7", "status")))
+                                            Kliknij(f.cmdZamowwPelveRex)
+                                        End Sub)
+                      K.GdyKomunikat(DialogResult.Yes)
+                      K.Gdy(Of frmUwagiDoZamowienia)(Sub(f) Kliknij(f.cmdAnuluj))
+                      K.GdyKomunikat(DialogResult.Yes)
+                      K.GdyKomunikat()
+                      K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamknij))
+                      Okna.frmMain.ShowDialog()
+                      K.Zatrzymaj()
+                      Assert.Equal("Zamówienie zostało złożone", K.Komunikaty(1))
+                      Assert.Equal("Wysyłka zamówienia została anulowana", K.Komunikaty(4))
+                      Dim Zamowienie As String = OdebraneWWW().Substring(Przed)
+                      Assert.Contains("POST /oferciarz/uwagi.php temat=zamowienie&email=jan.kowalski@firma.test&dane=", Zamowienie)
+                      Assert.Contains("nr 7", Zamowienie)
+                      Assert.Contains("<td>KIP-200</td><td>" & Formatuj(2) & "</td><td>" & Formatuj(240) & "</td><td>" & Formatuj(480) & "</td>", Zamowienie)
+                      Assert.Contains("Razem brutto: " & Formatuj(480 * 1.23), Zamowienie)
+                      Assert.Contains("Uwagi: Prosze o szybka dostawe", Zamowienie)
+                      Assert.Equal(1, Zamowienie.Split({"temat=zamowienie"}, StringSplitOptions.None).Length - 1)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RaportOfertZapisujeWidoczneOferty()
+        NaWatkuUI(Sub()
+                      NowyKatalog()
+                      PobierzDane()
+                      DodajOferte(1, "Hotel <Lipy>", 0, "11/02/2026", "", {101, 2, 240, 320})
+                      DodajOferte(2, "Apteka", 1, "11/20/2026", "", {105, 1, 520, 699})
+                      DodajOferte(3, "Szkoła", 4, "12/05/2026", "", {107, 10, 18, 29.9})
+                      Dim K As New Kierowca
+                      K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdRaport))
+                      K.Gdy(Of frmPrzegladarka)(Function(f) f.rtb.Text.Contains("Koniec raportu"), Sub(f) Kliknij(f.cmdZamknij))
+                      K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamknij))
+                      Okna.frmMain.ShowDialog()
+                      K.Zatrzymaj()
+                      Dim Raport As String = File.ReadAllText(PublicznyKatalogZdjec & "raport.htm")
+                      Assert.Contains("<td>2&nbsp</td><td>20-11-2026&nbsp</td><td>Apteka Ewa Nowak &nbsp</td>", Raport)
+                      Assert.Contains("Hotel &lt;Lipy&gt;", Raport)
+                      Assert.DoesNotContain("Szkoła", Raport)
+                      Assert.Contains(Formatuj(699) & "&nbsp", Raport)
+                  End Sub)
+    End Sub
+
 End Class

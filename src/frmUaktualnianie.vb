@@ -123,9 +123,7 @@ Public Class frmUaktualnianie
             If CzyPrzerwano Then Return False
             Try
                 Down1.DownloadFile(New Uri(Plik(0)), Plik(1))
-            Catch ex As System.Net.WebException
-                ' The answer of a missing file is closed, or it keeps one of the few connections.
-                If ex.Response IsNot Nothing Then ex.Response.Close()
+            Catch
             End Try
             Postep(Plik(1))
         Next

@@ -199,9 +199,13 @@ Public Class Kierowca
         End Get
     End Property
 
+    Public Sub BezBledow()
+        Assert.True(Bledy.Count = 0, String.Join(vbLf, Bledy))
+    End Sub
+
     Public Sub Zatrzymaj()
         Zegar.Stop()
-        Assert.True(Bledy.Count = 0, String.Join(vbLf, Bledy))
+        BezBledow()
         Assert.True(Kroki.Count = 0, "Nie wykonano " & Kroki.Count & " kroków")
     End Sub
 

@@ -61,7 +61,10 @@ Namespace ADODB
             End Using
         End Function
 
-        ''' <summary>Turns Jet's #date# literals, outside quoted text, into SQLite's ISO text.</summary>
+        ''' <summary>
+        ''' Turns Jet's #date# literals, outside quoted text, into SQLite's ISO text, and Jet's
+        ''' left(), a keyword in SQLite, into the function lewy().
+        ''' </summary>
         Friend Shared Function ZamienSQL(Tekst As String) As String
             Dim Wynik As New StringBuilder
             Dim WCudzyslowie As Boolean = False
@@ -71,7 +74,10 @@ Namespace ADODB
                 If Znak = "'"c Then WCudzyslowie = Not WCudzyslowie
                 Dim Koniec As Integer = If(Znak = "#"c AndAlso Not WCudzyslowie, Tekst.IndexOf("#"c, i + 1), -1)
                 Dim Data As Date
-                If Koniec > i AndAlso CzytajDate(Tekst.Substring(i + 1, Koniec - i - 1), Data) Then
+                If Not WCudzyslowie AndAlso String.Compare(Tekst, i, "left(", 0, 5, StringComparison.OrdinalIgnoreCase) = 0 AndAlso (i = 0 OrElse Not Char.IsLetterOrDigit(Tekst(i - 1))) Then
+                    Wynik.Append("lewy(")
+                    i += 5
+                ElseIf Koniec > i AndAlso CzytajDate(Tekst.Substring(i + 1, Koniec - i - 1), Data) Then
                     Wynik.Append("'").Append(Data.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)).Append("'")
                     i = Koniec + 1
                 Else
@@ -192,7 +198,7 @@ Namespace ADODB
     End Class
 
     ' Jet's left(text, n).
-    <SqliteFunction(Name:="left", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    <SqliteFunction(Name:="lewy", Arguments:=2, FuncType:=FunctionType.Scalar)>
     Friend Class FunkcjaLeft
         Inherits SqliteFunction
 

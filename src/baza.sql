@@ -2,11 +2,11 @@
 -- baza.mdb beside Oferty.exe (an SQLite file, read through the ADODB stand-in in stubs/).
 CREATE TABLE setup (
   id INTEGER PRIMARY KEY, wersja_bazy INTEGER, wersja_towary INTEGER, wersja_kategorie INTEGER,
-  firma TEXT, imie TEXT, nazwisko TEXT, ulica TEXT, kod TEXT, miasto TEXT, nip TEXT, nip_krotki TEXT,
-  telefon TEXT, www TEXT, haslo TEXT, numerXR INTEGER, hasloXRplusPL TEXT, emailXRplusPL TEXT(50),
-  mail_user TEXT, mail_password TEXT, nadawcamaila TEXT, serwerSMTP TEXT, port INTEGER,
+  firma TEXT DEFAULT '', imie TEXT DEFAULT '', nazwisko TEXT DEFAULT '', ulica TEXT DEFAULT '', kod TEXT DEFAULT '', miasto TEXT DEFAULT '', nip TEXT DEFAULT '', nip_krotki TEXT DEFAULT '',
+  telefon TEXT DEFAULT '', www TEXT DEFAULT '', haslo TEXT DEFAULT '', numerXR INTEGER, hasloXRplusPL TEXT DEFAULT '', emailXRplusPL TEXT(50) DEFAULT '',
+  mail_user TEXT DEFAULT '', mail_password TEXT DEFAULT '', nadawcamaila TEXT DEFAULT '', serwerSMTP TEXT DEFAULT '', port INTEGER,
   sprawdzone_parametry_maila INTEGER DEFAULT 0,
-  SPAMmail_user TEXT, SPAMmail_password TEXT, SPAMnadawcamaila TEXT, SPAMserwerSMTP TEXT, SPAMport INTEGER,
+  SPAMmail_user TEXT DEFAULT '', SPAMmail_password TEXT DEFAULT '', SPAMnadawcamaila TEXT DEFAULT '', SPAMserwerSMTP TEXT DEFAULT '', SPAMport INTEGER,
   SPAMsprawdzone_parametry_maila INTEGER DEFAULT 0,
   ostatnia_oferta DOUBLE DEFAULT 0, liczycodnetto INTEGER DEFAULT 1, kolorlisty1 DOUBLE, kolorlisty2 DOUBLE,
   sortowanie_ofert INTEGER DEFAULT 1, sortowanie_towarow INTEGER DEFAULT 1,

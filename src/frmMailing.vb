@@ -330,6 +330,8 @@ Public Class frmMailing
                 Kontynuacja = True
             Catch ex As Exception
                 Kontynuacja = False
+                ' The download may finish on this thread (it does under Mono), so it is let through.
+                Application.DoEvents()
             End Try
         End While
 

@@ -213,7 +213,7 @@ Public Class frmSetup
         rtb.Text = wynik
 
         If wynik = "ok" Then MsgBox("Mail wyslany prawidlowo na adres " & DaneFirmy.Email, MsgBoxStyle.OkOnly, "Potwierdzenie") : BylaZmianaParametrowMaila = 2 : DaneFirmy.SprawdzoneParametryMaila = 1 _
-        Else : MsgBox("Blad wysylania maila", MsgBoxStyle.Critical, "Blad") : DaneFirmy.SprawdzoneParametryMaila = 0
+        Else MsgBox("Blad wysylania maila", MsgBoxStyle.Critical, "Blad") : DaneFirmy.SprawdzoneParametryMaila = 0
         ' Zapisuje parametry maila
         sql = "UPDATE setup SET sprawdzone_parametry_maila=" & DaneFirmy.SprawdzoneParametryMaila
         WykonajSQL(sql)

@@ -49,6 +49,7 @@ Public Module Pomocnik
                         Catch ex As Exception
                             Blad = ExceptionDispatchInfo.Capture(ex)
                         Finally
+                            Kierowca.ZatrzymajWszystkie()
                             Gotowe.Set()
                         End Try
                     End Sub)
@@ -171,8 +172,22 @@ Public Class Kierowca
     Public ReadOnly Komunikaty As New List(Of String)
     Private Oczekuje As Boolean
 
+    Private Shared ReadOnly Wszyscy As New List(Of Kierowca)
+
     Public Sub New()
         Zegar.Start()
+        Wszyscy.Add(Me)
+    End Sub
+
+    ''' <summary>After a test: no driver acts on later windows, and no window stays open.</summary>
+    Public Shared Sub ZatrzymajWszystkie()
+        For Each K As Kierowca In Wszyscy
+            K.Zegar.Stop()
+        Next
+        Wszyscy.Clear()
+        For Each Okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Okno.Dispose()
+        Next
     End Sub
 
     Public Sub Gdy(Of T As Form)(ByVal Akcja As Action(Of T))
@@ -200,7 +215,7 @@ Public Class Kierowca
     End Property
 
     Public Sub BezBledow()
-        Assert.True(Bledy.Count = 0, String.Join(vbLf, Bledy))
+        Assert.True(Bledy.Count = 0, String.Join(vbLf & "--- ", Bledy))
     End Sub
 
     Public Sub Zatrzymaj()
@@ -238,7 +253,7 @@ Public Class Kierowca
                                                    End Try
                                                End Sub))
         ElseIf CzyKomunikat(Gora) Then
-            Bledy.Add("Nieoczekiwany komunikat: " & TekstKomunikatu(Gora))
+            Bledy.Add("Nieoczekiwany komunikat: " & TekstKomunikatu(Gora) & " w " & String.Join(" < ", Environment.StackTrace.Split({vbLf}, StringSplitOptions.None).Where(Function(w) w.Contains("Oferty.")).Select(Function(w) w.Trim())))
             Gora.DialogResult = DialogResult.OK
         ElseIf Czas.Elapsed > TimeSpan.FromSeconds(40) Then
             Bledy.Add("Nie pojawiło się okno kroku " & (Kroki.Count) & " od końca; na wierzchu: " & Gora.Name)

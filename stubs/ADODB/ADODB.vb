@@ -63,8 +63,10 @@ Namespace ADODB
 
         ''' <summary>
         ''' Turns Jet's #date# literals, outside quoted text, into SQLite's ISO text, and Jet's
-        ''' left(), a keyword in SQLite, into the function lewy().
+        ''' left() and isnull(), keywords in SQLite, into the functions lewy() and pusty().
         ''' </summary>
+        Private Shared ReadOnly FunkcjeJet As New Dictionary(Of String, String) From {{"left(", "lewy("}, {"isnull(", "pusty("}}
+
         Friend Shared Function ZamienSQL(Tekst As String) As String
             Dim Wynik As New StringBuilder
             Dim WCudzyslowie As Boolean = False
@@ -74,9 +76,10 @@ Namespace ADODB
                 If Znak = "'"c Then WCudzyslowie = Not WCudzyslowie
                 Dim Koniec As Integer = If(Znak = "#"c AndAlso Not WCudzyslowie, Tekst.IndexOf("#"c, i + 1), -1)
                 Dim Data As Date
-                If Not WCudzyslowie AndAlso String.Compare(Tekst, i, "left(", 0, 5, StringComparison.OrdinalIgnoreCase) = 0 AndAlso (i = 0 OrElse Not Char.IsLetterOrDigit(Tekst(i - 1))) Then
-                    Wynik.Append("lewy(")
-                    i += 5
+                Dim Funkcja As String = If(WCudzyslowie OrElse (i > 0 AndAlso Char.IsLetterOrDigit(Tekst(i - 1))), Nothing, FunkcjeJet.Keys.FirstOrDefault(Function(f) String.Compare(Tekst, i, f, 0, f.Length, StringComparison.OrdinalIgnoreCase) = 0))
+                If Funkcja IsNot Nothing Then
+                    Wynik.Append(FunkcjeJet(Funkcja))
+                    i += Funkcja.Length
                 ElseIf Koniec > i AndAlso CzytajDate(Tekst.Substring(i + 1, Koniec - i - 1), Data) Then
                     Wynik.Append("'").Append(Data.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)).Append("'")
                     i = Koniec + 1
@@ -210,7 +213,7 @@ Namespace ADODB
     End Class
 
     ' Jet's isnull(value): true (-1) for NULL.
-    <SqliteFunction(Name:="isnull", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    <SqliteFunction(Name:="pusty", Arguments:=1, FuncType:=FunctionType.Scalar)>
     Friend Class FunkcjaIsNull
         Inherits SqliteFunction
 

@@ -22,7 +22,7 @@ Namespace AddEmailLib
         ''' <summary>Zalaczniki holds the attachment paths separated by ";".</summary>
         Public Function SimpleSendAttachment(Nadawca As String, Adresat As String, Temat As String, Tresc As String, Zalaczniki As String, ByRef Opis As String) As Integer
             Try
-                Using Wiadomosc As New MailMessage(New MailAddress(Nadawca), New MailAddress(Adresat))
+                Using Wiadomosc As New MailMessage(Adres(Nadawca), Adres(Adresat))
                     Wiadomosc.Subject = Temat
                     Wiadomosc.Body = Tresc
                     Wiadomosc.IsBodyHtml = True
@@ -44,6 +44,13 @@ Namespace AddEmailLib
                 Opis = ex.Message
                 Return 1
             End Try
+        End Function
+
+        ''' <summary>An address given as "address" or as "Name &lt;address&gt;".</summary>
+        Private Shared Function Adres(Tekst As String) As MailAddress
+            Dim Poczatek As Integer = Tekst.LastIndexOf("<"c)
+            If Poczatek < 0 OrElse Not Tekst.EndsWith(">") Then Return New MailAddress(Tekst.Trim())
+            Return New MailAddress(Tekst.Substring(Poczatek + 1, Tekst.Length - Poczatek - 2).Trim(), Tekst.Substring(0, Poczatek).Trim())
         End Function
     End Class
 

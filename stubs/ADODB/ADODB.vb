@@ -49,6 +49,11 @@ Namespace ADODB
 
         Friend Function Wykonaj(Tekst As String, Parametry As Object()) As Recordset
             If State = 0 Then Throw New InvalidOperationException("Połączenie jest zamknięte")
+            ' A column added through another connection (DodajPole) is seen only once this
+            ' connection has read the schema again.
+            Using Schemat As New SqliteCommand("SELECT count(*) FROM sqlite_master", Baza)
+                Schemat.ExecuteScalar()
+            End Using
             Using Polecenie As New SqliteCommand(ZamienSQL(Tekst), Baza)
                 If Parametry IsNot Nothing Then
                     For Each Wartosc As Object In Parametry

@@ -77,7 +77,13 @@ Public Module Pomocnik
         PublicznyLiczymyOdCenyNetto = 1
         KolorGot = Drawing.Color.Yellow
         KolorLost = Drawing.Color.White
+        ' The program's module state as a fresh start leaves it.
         Baner = Nothing
+        IloscCena = Nothing
+        Towar = Nothing
+        DziewiczeDane = Nothing
+        DaneFirmy = Nothing
+        Ustawienia = Nothing
         PublicznyPlikSzablonu = ""
         PolaczzBaza()
         Return Katalog

@@ -117,6 +117,10 @@ Public Class TestyUstawien
                                                    Assert.Equal("Znaleziono rekordow: " & vbTab & vbTab & vbTab & "4", f.rtbKoment.Lines(0))
                                                    Assert.Equal({"2", "1", "1"}, f.rtbKoment.Lines.Skip(1).Take(3).Select(Function(l) l.Split(vbTab).Last()).ToArray())
                                                    Assert.Equal("bledny", f.rtbImport.Text.Trim())
+                                                   Dim Ponownie As New ADODB.Connection
+                                                   Ponownie.Open(Polaczenie.ConnectionString)
+                                                   Assert.Equal(3L, CLng(Ponownie.Execute("SELECT count(id) AS ile FROM baza_maile").Fields("ile").Value))
+                                                   Ponownie.Close()
                                                    f.lvwSpis.Items(1).Selected = True
                                                    Kliknij(f.cmdKasowanie)
                                                End Sub)

@@ -39,6 +39,7 @@ Module SerwerWWW
                 Dim Naglowek As String = CzytajNaglowek(Strumien)
                 Dim Linie() As String = Naglowek.Split(New String() {vbCrLf}, StringSplitOptions.None)
                 Dim Zadanie() As String = Linie(0).Split(" "c)
+                If Zadanie.Length < 3 Then Exit Sub
                 Dim Dlugosc As Integer = 0
                 For Each Linia As String In Linie
                     If Linia.StartsWith("Content-Length:", StringComparison.OrdinalIgnoreCase) Then Dlugosc = CInt(Linia.Substring(15).Trim())

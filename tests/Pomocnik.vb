@@ -153,6 +153,25 @@ Public Module Pomocnik
         Pole.Checked = Stan
     End Sub
 
+    ''' <summary>Picks an option as the user does, the option taking the focus.</summary>
+    Public Sub Zaznacz(ByVal Opcja As RadioButton)
+        Opcja.Focus()
+        Opcja.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Runs Cialo while the offer and shop database server is out of reach (MariaDB stopped), and
+    ''' starts it again afterwards.
+    ''' </summary>
+    Public Sub BezSerweraBaz(ByVal Cialo As Action)
+        Process.Start("service", "mariadb stop").WaitForExit()
+        Try
+            Cialo()
+        Finally
+            Process.Start("service", "mariadb start").WaitForExit()
+        End Try
+    End Sub
+
     ''' <summary>Types into a text box as the user does: it gets the focus, then its text.</summary>
     Public Sub Wpisz(ByVal Pole As Control, ByVal Tekst As String)
         Pole.Focus()

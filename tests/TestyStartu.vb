@@ -153,4 +153,31 @@ Public Class TestyStartu
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' With the database server out of reach an update says so and changes nothing, and the
+    ''' main window counts the start as offline, past 20 of them telling the user and closing.
+    ''' </summary>
+    <Fact>
+    Public Sub BezSerweraBazNicSieNieZmieniaALicznikOfflineRosnie()
+        NaWatkuUI(Sub()
+                      NowyKatalog()
+                      WykonajSQL("UPDATE setup SET offline=20")
+                      BezSerweraBaz(Sub()
+                                        Dim K As New Kierowca
+                                        K.GdyKomunikat()
+                                        K.GdyKomunikat()
+                                        PublicznyCoUaktualniac = 1
+                                        Okna.frmUaktualnianie.ShowDialog()
+                                        Okna.frmMain.ShowDialog()
+                                        K.Zatrzymaj()
+                                        Assert.Equal("Brak połączenia z serwerem, bazy danych nie zostały uaktualnione.", K.Komunikaty(0))
+                                        Assert.StartsWith("Program należy regularnie włączać w trybie ONLINE", K.Komunikaty(1))
+                                    End Sub)
+                      PolaczzBaza()
+                      Assert.Equal(21L, CLng(Wartosc("SELECT * FROM setup", "offline")))
+                      Assert.Equal("", RSwew.Fields("MYSQL_data_towary").Value.ToString)
+                      Assert.Equal(0L, CLng(Wartosc("SELECT count(id) AS ile FROM towary", "ile")))
+                  End Sub)
+    End Sub
+
 End Class

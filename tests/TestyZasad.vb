@@ -110,11 +110,11 @@ Public Class TestyZasad
                       K.Gdy(Of frmIlosci)(Sub(f)
                                               Assert.Equal("110", f.txtCena.Text)
                                               Assert.Equal("30", f.lblZysk.Text)
-                                              Zaznacz2(f.optWgNarzutu)
+                                              Zaznacz(f.optWgNarzutu)
                                               Assert.Equal({"100", "25"}, {f.txtCena.Text, f.lblNarzut.Text})
                                               Wpisz(f.txtNarzut, "50")
                                               Assert.Equal("120", f.txtCena.Text)
-                                              Zaznacz2(f.optRecznie)
+                                              Zaznacz(f.optRecznie)
                                               Assert.Equal("0", f.txtCena.Text)
                                               Wpisz(f.txtCena, "95,5")
                                               f.nmrIlosc.Value = 3
@@ -131,11 +131,6 @@ Public Class TestyZasad
                       K.Zatrzymaj()
                       Assert.Equal(0, IloscCena.Ilosc)
                   End Sub)
-    End Sub
-
-    Private Shared Sub Zaznacz2(ByVal Opcja As RadioButton)
-        Opcja.Focus()
-        Opcja.Checked = True
     End Sub
 
 End Class

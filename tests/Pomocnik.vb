@@ -193,6 +193,10 @@ Public Class Kierowca
     Private ReadOnly Kroki As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents Zegar As New System.Windows.Forms.Timer With {.Interval = 50}
     Private ReadOnly Czas As Stopwatch = Stopwatch.StartNew()
+    Private ReadOnly NaWierzchu As Stopwatch = Stopwatch.StartNew()
+    Private OstatniaGora As Form
+    ''' <summary>How long a window is on top before a step acts on it, in milliseconds.</summary>
+    Public Zwloka As Integer = 300
     Public ReadOnly Bledy As New List(Of String)
     Public ReadOnly Komunikaty As New List(Of String)
     Private Oczekuje As Boolean
@@ -261,6 +265,13 @@ Public Class Kierowca
     Private Sub Zegar_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Zegar.Tick
         Dim Gora As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.IsHandleCreated)
         If Gora Is Nothing OrElse Oczekuje Then Exit Sub
+        ' As a user, a step acts on a window only a moment after it came on top, once the
+        ' program's own first timers (frmMain's banner check at 100 ms) have run.
+        If Gora IsNot OstatniaGora Then
+            OstatniaGora = Gora
+            NaWierzchu.Restart()
+        End If
+        If NaWierzchu.ElapsedMilliseconds < Zwloka Then Exit Sub
         If Kroki.Count > 0 AndAlso Kroki(0).Key(Gora) Then
             Dim Krok As Action(Of Form) = Kroki(0).Value
             Kroki.RemoveAt(0)

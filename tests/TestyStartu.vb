@@ -117,7 +117,8 @@ Public Class TestyStartu
         NaWatkuUI(Sub()
                       NowyKatalog()
                       CzyPrzerwanoSciaganieDanychPrzyPierwszymUruchomieniu = False
-                      Dim K As New Kierowca
+                      ' Anuluj is pressed at once, while the short update still runs.
+                      Dim K As New Kierowca With {.Zwloka = 0}
                       K.Gdy(Of frmUaktualnianie)(Sub(f) Kliknij(f.cmdAnuluj))
                       PublicznyCoUaktualniac = 1
                       Okna.frmUaktualnianie.ShowDialog()

@@ -79,8 +79,10 @@ Module SerwerWWW
                         End If
                 End Select
 
+                ' Mono reads Proxy-Connection for a request sent through a proxy: without it the
+                ' client may send its next request down this closed connection.
                 Dim Poczatek() As Byte = Encoding.ASCII.GetBytes("HTTP/1.1 " & Status & If(Status = 200, " OK", " Not Found") & vbCrLf &
-                    "Content-Length: " & Odpowiedz.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                    "Content-Length: " & Odpowiedz.Length & vbCrLf & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf)
                 Strumien.Write(Poczatek, 0, Poczatek.Length)
                 Strumien.Write(Odpowiedz, 0, Odpowiedz.Length)
             End Using

@@ -540,7 +540,7 @@ Public Class frmMain
 
             If PolaczzBazaMySQL(0) = False Then
                 'program nie moze nawiazac polaczenia z serwerem, aktualizacja z serwera nie jest mozliwa
-                sql = "UPDATE setup SET offline=offline+1"
+                sql = "UPDATE setup SET offline=offline+1 WHERE offline<>-1"
                 WykonajSQL(sql)
 
                 sql = "SELECT offline FROM setup"

@@ -181,4 +181,29 @@ Public Class TestyStartu
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A start that the licence check refuses, then a start with the database server out of
+    ''' reach: the refusal outlives the offline counter, the program is blocked and closes.
+    ''' </summary>
+    <Fact>
+    Public Sub OdmowaAutoryzacjiBlokujeStartBezSerweraBaz()
+        NaWatkuUI(Sub()
+                      NowyKatalog()
+                      Zaloguj()
+                      Dim K As New Kierowca
+                      K.Gdy(Of frmMain)(Function(f) f.picBaner2.Visible, Sub(f) Kliknij(f.cmdZamknij))
+                      Okna.frmMain.ShowDialog()
+                      PolaczzBaza()
+                      BezSerweraBaz(Sub()
+                                        K.GdyKomunikat()
+                                        Okna.frmMain.ShowDialog()
+                                        K.Zatrzymaj()
+                                    End Sub)
+                      Assert.Equal({"Program został zablokowany, proszę skontaktować sie z Doradcą PelveRex.pl"}, K.Komunikaty)
+                      Assert.Equal(0, Polaczenie.State)
+                      PolaczzBaza()
+                      Assert.Equal(-1L, CLng(Wartosc("SELECT offline FROM setup", "offline")))
+                  End Sub)
+    End Sub
+
 End Class

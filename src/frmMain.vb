@@ -461,6 +461,7 @@ Public Class frmMain
     End Sub
 
     Private Sub chkFiltrAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkFiltrAll.CheckedChanged
+        chkFiltrAll.Focus()
         chkFiltrBiezace.Checked = chkFiltrAll.Checked
         chkFiltrOdmowa.Checked = chkFiltrAll.Checked
         chkFiltrZamowione.Checked = chkFiltrAll.Checked

@@ -150,8 +150,9 @@ Public Class TestyOfert
                                             Assert.NotEqual(Ustawienia.KolorListy1, Ustawienia.KolorListy2)
                                             Zaznacz(f.chkFiltrOdmowa, True)
                                             Assert.Equal({"3", "2", "1"}, Numery())
-                                            Zaznacz(f.chkFiltrAll, True)
-                                            Assert.True(f.chkFiltrZrealizowane.Checked)
+                                            ' A mouse click under Mono: Click while the box is not focused.
+                                            Zdarzenie(f.chkFiltrAll, "OnClick")
+                                            Assert.True({f.chkFiltrAll, f.chkFiltrBiezace, f.chkFiltrZamowione, f.chkFiltrZrealizowane, f.chkFiltrZrealizowanaInna, f.chkFiltrOdmowa}.All(Function(p) p.Checked))
                                             Kliknij(f.cmdSortSumaOfertyRosnaco)
                                             Assert.Equal({"3", "1", "2"}, Numery())
                                             Kliknij(f.cmdSortDataSporzadzeniaRosnaco)

@@ -191,7 +191,7 @@ Module modFunkcje
             myRequest.ContentType = "application/x-www-form-urlencoded"
 
             ' POST DATA
-            Dim encoding As New System.Text.ASCIIEncoding()
+            Dim encoding As New System.Text.UTF8Encoding()
             Dim PostBytes As Byte() = encoding.GetBytes(POSTdata)
             ' ContentLength must be set before GetRequestStream and equal the bytes written.
             myRequest.ContentLength = PostBytes.Length
@@ -280,7 +280,7 @@ Module modFunkcje
         WierszeTab = WierszeTab & CzesciListyPlac6
 
         ' WierszeTab is sent as the dane field, after email, in one form string;
-        ' OdczytajInternetPost encodes it as ASCII, so any non-ASCII character arrives as "?".
+        ' OdczytajInternetPost encodes it as UTF-8, so Polish letters arrive as they are.
         OdczytajInternetPost("http://sklep.example/oferciarz/uwagi.php", "temat=zamowienie&email=" & DaneFirmy.Email & "&dane=" & WierszeTab)
         MsgBox("Zamówienie zostało złożone")
     End Sub

@@ -311,7 +311,7 @@ Public Class TestyOfert
                       Assert.Equal("Wysyłka zamówienia została anulowana", K.Komunikaty(4))
                       Dim Zamowienie As String = OdebraneWWW().Substring(Przed)
                       Assert.Contains("POST /oferciarz/uwagi.php temat=zamowienie&email=jan.kowalski@firma.test&dane=", Zamowienie)
-                      Assert.Contains("nr 7", Zamowienie)
+                      Assert.Contains("Zamówienie do oferty nr 7", Zamowienie)
                       Assert.Contains("<td>KIP-200</td><td>" & Formatuj(2) & "</td><td>" & Formatuj(240) & "</td><td>" & Formatuj(480) & "</td>", Zamowienie)
                       Assert.Contains("Razem brutto: " & Formatuj(480 * 1.23), Zamowienie)
                       Assert.Contains("Uwagi: Prosze o szybka dostawe", Zamowienie)

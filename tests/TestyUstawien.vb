@@ -168,7 +168,7 @@ Public Class TestyUstawien
                       Dim K As New Kierowca
                       K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdUwagi))
                       K.Gdy(Of frmUwagi)(Sub(f)
-                                             Wpisz(f.txtUwagi, "Dodajcie eksport do PDF")
+                                             Wpisz(f.txtUwagi, "Dodajcie eksport do PDF z łącznym zyskiem")
                                              Kliknij(f.cmdWyslij)
                                              Assert.False(f.txtUwagi.Visible)
                                              Kliknij(f.cmdAnuluj)
@@ -181,7 +181,7 @@ Public Class TestyUstawien
                       K.Zatrzymaj()
                       Assert.Equal("Prośba o kontakt została wysłana !", K.Komunikaty(0))
                       Dim Odebrane As String = OdebraneWWW().Substring(Przed)
-                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi&dane=Dodajcie eksport do PDF  email: jan.kowalski@firma.test", Odebrane)
+                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi&dane=Dodajcie eksport do PDF z łącznym zyskiem  email: jan.kowalski@firma.test", Odebrane)
                       Assert.Contains("GET /oferciarz/helpZoferciarza.php?email=jan.kowalski@firma.test&telefon=600100200", Odebrane)
                   End Sub)
     End Sub

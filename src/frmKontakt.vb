@@ -6,7 +6,7 @@ Public Class frmKontakt
         cmdKontakt.Refresh()
         Me.Refresh()
         ' Only the exact reply "ok" counts as success.
-        If OdczytajInternet("http://www.pelverex.pl/oferciarz/helpZoferciarza.php?email=" & DaneFirmy.Email & "&telefon=" & DaneFirmy.Telefon) = "ok" Then
+        If OdczytajInternet("http://www.pelverex.pl/oferciarz/helpZoferciarza.php?email=" & Uri.EscapeDataString(DaneFirmy.Email) & "&telefon=" & Uri.EscapeDataString(DaneFirmy.Telefon)) = "ok" Then
             tmrWylacz.Enabled = True
         Else
             MsgBox("Próba połączenia z serwerem nie powiodła się!")

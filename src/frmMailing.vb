@@ -3,6 +3,7 @@ Imports System.Net
 Public Class frmMailing
     Dim Down1 As WebClient
     Dim Tresc As String
+    Dim SzablonPobrany As Boolean
 
     Private Sub cmdAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
@@ -81,7 +82,7 @@ Public Class frmMailing
     Private Sub cmdKasujWszystkieMaile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKasujWszystkieMaile.Click
         Dim SQL As String
 
-        If lvwSpis.SelectedItems.Count = 0 Then
+        If lvwSpis.Items.Count = 0 Then
             Exit Sub
         End If
 
@@ -246,7 +247,7 @@ Public Class frmMailing
 
             If WyslijMaila(Tresc, txtTytul.Text, gdzie, DaneFirmy.SPAMEmail, DaneFirmy.SPAMNadawcaMaila, DaneFirmy.SPAMHasloMaila, DaneFirmy.SPAMSerwerSMTP, DaneFirmy.SPAMPort, DaneFirmy.SSL, False, "") = "ok" Then
                 Infa = Infa & " ... wysłany "
-                SQL = "UPDATE baza_maile SET data=#" & Date.Today & "# WHERE id=" & id
+                SQL = "UPDATE baza_maile SET data=#" & Format(Date.Today, "MM\/dd\/yyyy") & "# WHERE id=" & id
                 WykonajSQL(SQL)
                 Wok = Wok + 1
             Else
@@ -323,6 +324,12 @@ Public Class frmMailing
     Private Sub PodmienWartosciOgolne()
         Dim Kontynuacja As Boolean
 
+        ' A file still being written would be read in part, so the template is read only once its
+        ' download has finished; the download may finish on this thread (it does under Mono).
+        While Not SzablonPobrany
+            Application.DoEvents()
+        End While
+
         Kontynuacja = False
         While Kontynuacja = False
             Try
@@ -342,6 +349,7 @@ Public Class frmMailing
 
     Private Sub SciagnijSzablonyMaili(ByVal Zrodlo As String, ByVal Archiwum As String)
         Down1 = New WebClient
+        SzablonPobrany = False
 
         AddHandler Down1.DownloadProgressChanged, AddressOf OnDownloadProgressChanged1
         AddHandler Down1.DownloadFileCompleted, AddressOf OnFileDownloadCompleted1
@@ -354,6 +362,7 @@ Public Class frmMailing
     Private Sub OnFileDownloadCompleted1(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         Dim StatusText As String
 
+        SzablonPobrany = True
         If e.Cancelled Then
             StatusText = "Przerwano "
         ElseIf (Not e.Error Is Nothing) Then

@@ -20,7 +20,7 @@ Public Class frmSetup
 
     Private Sub chkHasloAktywne_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If chkHasloAktywne.Checked = False Then
-            sql = "UPDATE setup SET haslo='" & TekstSQL(txtHaslo.Text) & "'"
+            sql = "UPDATE setup SET haslo=''"
             WykonajSQL(sql)
             MsgBox("Haslo dostepu do programu zostalo WYLACZONE !")
         Else

@@ -11,9 +11,11 @@ Public Class frmStarter
 
         If Len(Dir$(sciezkaDoConfig, vbNormal)) = 0 Then
 
-            If Len(Dir$(PublicznyKatalogGlowny, vbDirectory)) = 0 Then MkDir(PublicznyKatalogGlowny)
             CzyPierwszeUruchomienie = True
         End If
+        ' The data folder is made whenever it is missing, also when config.ini beside the program
+        ' was left by an earlier start.
+        If Len(Dir$(PublicznyKatalogGlowny, vbDirectory)) = 0 Then MkDir(PublicznyKatalogGlowny)
 
         ' The template database is copied only when no copy exists, so existing data is never
         ' overwritten.

@@ -67,7 +67,7 @@ Public Class frmStronaPowitalna
 
     Private Sub frmStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mNazwaPliku As String
-        mNazwaPliku = Application.StartupPath & "/regulamin.rtf"
+        mNazwaPliku = PublicznyKatalogGlowny & "/regulamin.rtf"
         Dim mZawartoscPlikuRegulaminu As String
         mZawartoscPlikuRegulaminu = My.Resources.TERMS_OF_USE
         ZapiszDoPliku(mZawartoscPlikuRegulaminu, mNazwaPliku)
@@ -80,6 +80,7 @@ Public Class frmStronaPowitalna
             MsgBox("Podaj email lub numer klienta !")
             Exit Sub
         End If
+        WylaczPodpowiedzi()
         Dim mOdp As String
         mOdp = OdczytajInternet("http://www.sklep.example/oferciarz/restore.php?email=" & Uri.EscapeDataString(txtNumer.Text))
         If Microsoft.VisualBasic.Left(mOdp, 3) = "OK!" Then

@@ -51,16 +51,17 @@ Module modBaza
         dbConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0 ;Data Source=" & Sciezka _
                                        & " ;Persist Security Info=False;"
 
-        dbConnection.Open()
         Dim cmd As String = "ALTER TABLE " & Tabela & " ADD COLUMN " & Pole & " " & Typ
 
         Try
-
+            ' A missing database file comes back as the message, so PolaczzBaza can say so.
+            dbConnection.Open()
             dbConnection.Execute(cmd)
-            dbConnection.Close()
         Catch ex As Exception
             Txt = ex.Message
-
+        Finally
+            ' Closed also when the column already exists, as on every start after the first.
+            If dbConnection.State = 1 Then dbConnection.Close()
         End Try
 
         Return Txt

@@ -279,9 +279,13 @@ Module modFunkcje
         CzesciListyPlac6 = Replace(CzesciListyPlac6, "xxxUWAGIxxx", IIf(Len(Zamowienie.Uwagi) = 0, "Brak uwag", Zamowienie.Uwagi))
         WierszeTab = WierszeTab & CzesciListyPlac6
 
-        ' WierszeTab is sent as the dane field, after email, in one form string;
-        ' OdczytajInternetPost encodes it as UTF-8, so Polish letters arrive as they are.
-        OdczytajInternetPost("http://sklep.example/oferciarz/uwagi.php", "temat=zamowienie&email=" & DaneFirmy.Email & "&dane=" & WierszeTab)
+        ' WierszeTab is sent as the dane field, after email, in one form string, each value
+        ' form-encoded from UTF-8, so Polish letters and the page's own "&" arrive as they are.
+        ' OdczytajInternetPost gives a failure back as the text "An error occurred: ...".
+        If Left(OdczytajInternetPost("http://sklep.example/oferciarz/uwagi.php", "temat=zamowienie&email=" & System.Net.WebUtility.UrlEncode(DaneFirmy.Email) & "&dane=" & System.Net.WebUtility.UrlEncode(WierszeTab)), 18) = "An error occurred:" Then
+            MsgBox("Próba połączenia z serwerem nie powiodła się!")
+            Exit Sub
+        End If
         MsgBox("Zamówienie zostało złożone")
     End Sub
 

@@ -278,7 +278,8 @@ Public Class TestyOfert
 
     ''' <summary>
     ''' Ordering posts the order page with the seller's remarks and marks the offer ordered; an
-    ''' order cancelled in the remarks window posts nothing.
+    ''' order cancelled in the remarks window posts nothing; an order the server does not get is
+    ''' not reported as placed.
     ''' </summary>
     <Fact>
     Public Sub ZamowienieWysylaStroneZamowieniaIOznaczaOferte()
@@ -292,7 +293,7 @@ Public Class TestyOfert
                       K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamowwPelveRex))
                       K.GdyKomunikat(DialogResult.Yes)
                       K.Gdy(Of frmUwagiDoZamowienia)(Sub(f)
-                                                         Wpisz(f.rtbUwagi, "Proszę o szybką dostawę")
+                                                         Wpisz(f.rtbUwagi, "Proszę o szybką dostawę & montaż")
                                                          Kliknij(f.cmdWyslij)
                                                      End Sub)
                       K.GdyKomunikat()
@@ -304,17 +305,31 @@ Public Class TestyOfert
                       K.Gdy(Of frmUwagiDoZamowienia)(Sub(f) Kliknij(f.cmdAnuluj))
                       K.GdyKomunikat(DialogResult.Yes)
                       K.GdyKomunikat()
+                      Dim Posrednik As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+                      ' The web server out of reach: a proxy where nothing listens.
+                      K.Gdy(Of frmMain)(Sub(f)
+                                            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+                                            Kliknij(f.cmdZamowwPelveRex)
+                                        End Sub)
+                      K.GdyKomunikat(DialogResult.Yes)
+                      K.Gdy(Of frmUwagiDoZamowienia)(Sub(f) Kliknij(f.cmdWyslij))
+                      K.GdyKomunikat()
                       K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamknij))
-                      Okna.frmMain.ShowDialog()
+                      Try
+                          Okna.frmMain.ShowDialog()
+                      Finally
+                          Net.WebRequest.DefaultWebProxy = Posrednik
+                      End Try
                       K.Zatrzymaj()
                       Assert.Equal("Zamówienie zostało złożone", K.Komunikaty(1))
                       Assert.Equal("Wysyłka zamówienia została anulowana", K.Komunikaty(4))
+                      Assert.Equal("Próba połączenia z serwerem nie powiodła się!", K.Komunikaty(6))
                       Dim Zamowienie As String = OdebraneWWW().Substring(Przed)
-                      Assert.Contains("POST /oferciarz/uwagi.php temat=zamowienie&email=jan.kowalski@firma.test&dane=", Zamowienie)
+                      Assert.Contains("POST /oferciarz/uwagi.php temat=zamowienie | email=jan.kowalski@firma.test | dane=", Zamowienie)
                       Assert.Contains("Zamówienie do oferty nr 7", Zamowienie)
                       Assert.Contains("<td>KIP-200</td><td>" & Formatuj(2) & "</td><td>" & Formatuj(240) & "</td><td>" & Formatuj(480) & "</td>", Zamowienie)
                       Assert.Contains("Razem brutto: " & Formatuj(480 * 1.23), Zamowienie)
-                      Assert.Contains("Uwagi: Prosze o szybka dostawe", Zamowienie)
+                      Assert.Contains("Uwagi: Prosze o szybka dostawe & montaz</p>", Zamowienie)
                       Assert.Equal(1, Zamowienie.Split({"temat=zamowienie"}, StringSplitOptions.None).Length - 1)
                   End Sub)
     End Sub

@@ -2,32 +2,36 @@ Public Class TestyStartu
 
     ''' <summary>
     ''' The program itself, started in an empty folder: it makes the data folders, copies the
-    ''' template database once, writes both config.ini files and opens the first-run window.
+    ''' template database once, writes both config.ini files and opens the first-run window, which
+    ''' writes its terms file into the data folder. Started again where the data folder is gone
+    ''' but config.ini beside the program is left, it lays the data folder out anew.
     ''' </summary>
     <Fact>
     Public Sub StartZakladaFolderyKopiujeBazeIRozpoznajePierwszeUruchomienie()
-        Dim Katalog As String = Path.Combine(Path.GetTempPath(), "oferty-start-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Katalog)
-        Dim Regulamin As String = Path.Combine(KatalogTestow, "regulamin.rtf")
         File.Delete(Path.Combine(KatalogTestow, "config.ini"))
-        File.Delete(Regulamin)
-        Dim Program As Process = Process.Start(New ProcessStartInfo("mono", Path.Combine(KatalogTestow, "Oferty.exe")) With {.WorkingDirectory = Katalog, .UseShellExecute = False})
-        Try
-            Dim Czas As Stopwatch = Stopwatch.StartNew()
-            While Not File.Exists(Regulamin) AndAlso Czas.Elapsed < TimeSpan.FromSeconds(60) AndAlso Not Program.HasExited
-                Threading.Thread.Sleep(200)
-            End While
-            Assert.True(File.Exists(Regulamin), "Nie otwarto okna pierwszego uruchomienia")
+        For Each Ponownie As Boolean In {False, True}
+            Dim Katalog As String = Path.Combine(Path.GetTempPath(), "oferty-start-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(Katalog)
             Dim Dane As String = Path.Combine(Katalog, "c:", "PelveRex_oferty")
-            For Each Folder As String In {"pictures", "sheets", "banners"}
-                Assert.True(Directory.Exists(Path.Combine(Dane, Folder)), Folder)
-            Next
-            Assert.Equal(File.ReadAllBytes(Path.Combine(KatalogTestow, "baza.mdb")), File.ReadAllBytes(Path.Combine(Dane, "baza.mdb")))
-            Assert.Equal("0", File.ReadAllText(Path.Combine(Dane, "config.ini")))
-            Assert.Equal("c:/PelveRex_oferty", File.ReadAllText(Path.Combine(KatalogTestow, "config.ini")))
-        Finally
-            If Not Program.HasExited Then Program.Kill()
-        End Try
+            Dim Regulamin As String = Path.Combine(Dane, "regulamin.rtf")
+            Assert.Equal(Ponownie, File.Exists(Path.Combine(KatalogTestow, "config.ini")))
+            Dim Program As Process = Process.Start(New ProcessStartInfo("mono", Path.Combine(KatalogTestow, "Oferty.exe")) With {.WorkingDirectory = Katalog, .UseShellExecute = False})
+            Try
+                Dim Czas As Stopwatch = Stopwatch.StartNew()
+                While Not File.Exists(Regulamin) AndAlso Czas.Elapsed < TimeSpan.FromSeconds(60) AndAlso Not Program.HasExited
+                    Threading.Thread.Sleep(200)
+                End While
+                Assert.True(File.Exists(Regulamin), "Nie otwarto okna pierwszego uruchomienia")
+                For Each Folder As String In {"pictures", "sheets", "banners"}
+                    Assert.True(Directory.Exists(Path.Combine(Dane, Folder)), Folder)
+                Next
+                Assert.Equal(File.ReadAllBytes(Path.Combine(KatalogTestow, "baza.mdb")), File.ReadAllBytes(Path.Combine(Dane, "baza.mdb")))
+                Assert.Equal("0", File.ReadAllText(Path.Combine(Dane, "config.ini")))
+                Assert.Equal("c:/PelveRex_oferty", File.ReadAllText(Path.Combine(KatalogTestow, "config.ini")))
+            Finally
+                If Not Program.HasExited Then Program.Kill()
+            End Try
+        Next
     End Sub
 
     <Fact>

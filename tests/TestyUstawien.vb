@@ -159,16 +159,22 @@ Public Class TestyUstawien
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Feedback and the contact request reach the server whole, with the form's own characters
+    ''' (&amp;, =, %, +) in the text and the phone number.
+    ''' </summary>
     <Fact>
     Public Sub UwagiIProsbaOKontaktTrafiajaNaSerwer()
         NaWatkuUI(Sub()
                       NowyKatalog()
                       Zaloguj()
+                      WykonajSQL("UPDATE setup SET telefon='+48 600 100 200'")
+                      WczytajSetup()
                       Dim Przed As Integer = OdebraneWWW().Length
                       Dim K As New Kierowca
                       K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdUwagi))
                       K.Gdy(Of frmUwagi)(Sub(f)
-                                             Wpisz(f.txtUwagi, "Dodajcie eksport do PDF z łącznym zyskiem")
+                                             Wpisz(f.txtUwagi, "Dodajcie eksport do PDF z łącznym zyskiem & marżą = 5% + VAT")
                                              Kliknij(f.cmdWyslij)
                                              Assert.False(f.txtUwagi.Visible)
                                              Kliknij(f.cmdAnuluj)
@@ -181,8 +187,8 @@ Public Class TestyUstawien
                       K.Zatrzymaj()
                       Assert.Equal("Prośba o kontakt została wysłana !", K.Komunikaty(0))
                       Dim Odebrane As String = OdebraneWWW().Substring(Przed)
-                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi&dane=Dodajcie eksport do PDF z łącznym zyskiem  email: jan.kowalski@firma.test", Odebrane)
-                      Assert.Contains("GET /oferciarz/helpZoferciarza.php?email=jan.kowalski@firma.test&telefon=600100200", Odebrane)
+                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi | dane=Dodajcie eksport do PDF z łącznym zyskiem & marżą = 5% + VAT  email: jan.kowalski@firma.test" & Environment.NewLine, Odebrane)
+                      Assert.Contains("GET /oferciarz/helpZoferciarza.php email=jan.kowalski@firma.test | telefon=+48 600 100 200" & Environment.NewLine, Odebrane)
                   End Sub)
     End Sub
 

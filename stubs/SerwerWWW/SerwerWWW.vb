@@ -1,7 +1,8 @@
 ' Stand-in for the maker's web server, under every host name the program calls, reached through
 ' the http_proxy setting (requests arrive with the whole address). It serves:
 ' - /oferciarz/login.php and restore.php: a plain stand-in for the sign-in service over konta.txt;
-' - /oferciarz/uwagi.php and helpZoferciarza.php: what they get is written to the record file;
+' - /oferciarz/uwagi.php and helpZoferciarza.php: the fields they get, of the address and of a form
+'   body, are written decoded to the record file, "name=value" joined by " | ";
 ' - /autoryzacja.php: the licence check, which this stand-in always refuses;
 ' - /oferciarz/<file>: the files of the folder pliki/ (banners, templates, pictures, sheets).
 ' Use: SerwerWWW.exe <port> <folder of konta.txt and pliki/> <record file>
@@ -65,7 +66,10 @@ Module SerwerWWW
                     Case "/oferciarz/restore.php"
                         Odpowiedz = Tekst(If(ZnajdzKonto(Wartosc(Parametry, "email")) Is Nothing, "blad", "OK!"))
                     Case "/oferciarz/uwagi.php", "/oferciarz/helpzoferciarza.php"
-                        Zapisz(Zadanie(0) & " " & Adres & " " & Encoding.UTF8.GetString(Tresc))
+                        For Each Pole As KeyValuePair(Of String, String) In CzytajParametry(Encoding.UTF8.GetString(Tresc))
+                            Parametry(Pole.Key) = Pole.Value
+                        Next
+                        Zapisz(Zadanie(0) & " " & Sciezka & " " & String.Join(" | ", Parametry.Select(Function(p) p.Key & "=" & p.Value)))
                         Odpowiedz = Tekst("ok")
                     Case "/autoryzacja.php"
                         Odpowiedz = Tekst("odmowa")

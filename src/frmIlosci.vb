@@ -64,7 +64,7 @@ Public Class frmIlosci
 
     Private Sub txtNarzut_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNarzut.TextChanged
         ' Non-numeric markup text keeps the previous Narzut.
-        If IsNumeric(txtNarzut.Text) Then IloscCena.Narzut = Val(txtNarzut.Text)
+        If IsNumeric(txtNarzut.Text) Then IloscCena.Narzut = valPR(txtNarzut.Text)
         ' Unlike on load, this price is not rounded.
         If optWgNarzutu.Checked Then txtCena.Text = Val(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100)
     End Sub
@@ -88,8 +88,8 @@ Public Class frmIlosci
     End Sub
 
     Private Sub txtCena_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCena.TextChanged
-        lblZysk.Text = Val(txtCena.Text) - Towar.CenaHurtNetto
-        lblNarzut.Text = Math.Round(((Val(txtCena.Text) - Towar.CenaHurtNetto) / Towar.CenaHurtNetto) * 100, 2)
+        lblZysk.Text = valPR(txtCena.Text) - Towar.CenaHurtNetto
+        lblNarzut.Text = Math.Round(((valPR(txtCena.Text) - Towar.CenaHurtNetto) / Towar.CenaHurtNetto) * 100, 2)
     End Sub
 
     Private Sub tmrStarter_Tick(sender As Object, e As EventArgs) Handles tmrStarter.Tick

@@ -249,7 +249,8 @@ Public Class frmMain
         frmOferta.Dispose()
         WczytajSpis()
 
-        If lvwSpis.SelectedItems.Count = 0 Then Exit Sub
+        ' A new status may hide the offer under the filters, so the list can be shorter now.
+        If lvwSpis.SelectedItems.Count = 0 Or ind >= lvwSpis.Items.Count Then Exit Sub
         lvwSpis.Items(ind).Selected = True
 
     End Sub
@@ -355,7 +356,7 @@ Public Class frmMain
         RecordSpis(5) = RS.Fields("telefon").Value.ToString.Replace("'", "''")
         RecordSpis(6) = RS.Fields("uwagi").Value.ToString.Replace("'", "''")
         RecordSpis(7) = RS.Fields("alarm").Value.ToString
-        RecordSpis(8) = RS.Fields("data_alarmu").Value
+        RecordSpis(8) = If(IsDBNull(RS.Fields("data_alarmu").Value), "Null", "#" & Format(RS.Fields("data_alarmu").Value, "MM\/dd\/yyyy") & "#")
         RecordSpis(9) = NaKropke(RS.Fields("wartosc").Value.ToString) 'zapis oferty przed rabatem
         RecordSpis(10) = NaKropke(RS.Fields("porabacie").Value.ToString) 'zapis oferty po rabacie 
         RecordSpis(11) = NaKropke(RS.Fields("zakup").Value.ToString) 'zapis wartosc zakupu towaru
@@ -370,9 +371,9 @@ Public Class frmMain
 
         Dim DbData As String
 
-        DbData = Format(Now, "MM/dd/yyyy")
+        DbData = Format(Now, "MM\/dd\/yyyy")
 
-        SQL = "INSERT INTO oferty_spis (data_sporzadzenia,numer,firma,imie,nazwisko,email,telefon,uwagi,alarm,data_alarmu,wartosc,porabacie,zakup) VALUES " & " (#" & DbData & "#," & TrimStr(NumerSklonowanejOferty) & ",'" & RecordSpis(1) & "','" & RecordSpis(2) & "','" & RecordSpis(3) & "','" & RecordSpis(4) & "','" & RecordSpis(5) & "','" & RecordSpis(6) & "'," & RecordSpis(7) & ",#" & RecordSpis(8) & "#," & RecordSpis(9) & "," & RecordSpis(10) & "," & RecordSpis(11) & ")"
+        SQL = "INSERT INTO oferty_spis (data_sporzadzenia,numer,firma,imie,nazwisko,email,telefon,uwagi,alarm,data_alarmu,wartosc,porabacie,zakup) VALUES " & " (#" & DbData & "#," & TrimStr(NumerSklonowanejOferty) & ",'" & RecordSpis(1) & "','" & RecordSpis(2) & "','" & RecordSpis(3) & "','" & RecordSpis(4) & "','" & RecordSpis(5) & "','" & RecordSpis(6) & "'," & RecordSpis(7) & "," & RecordSpis(8) & "," & RecordSpis(9) & "," & RecordSpis(10) & "," & RecordSpis(11) & ")"
 
         Dziennik(SQL)
         WykonajSQL(SQL)
@@ -443,7 +444,7 @@ Public Class frmMain
         'uwagi do oferty
         SQL = "SELECT * FROM oferty_spis WHERE numer=" & TrimStr(PublicznyNumerOferty)
         OtworzRS(SQL)
-        lblUwagiDoOferty.Text = RS.Fields("uwagi").Value
+        lblUwagiDoOferty.Text = RS.Fields("uwagi").Value.ToString
         RS.Close()
         RS = Nothing
 

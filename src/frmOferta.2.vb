@@ -16,7 +16,7 @@ Partial Public Class frmOferta
     Private Sub cmdZamknijZapisz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZamknijZapisz.Click
         Dim litm As ListViewItem
         Dim SQL As String
-        Dim Data As String = Format(Date.Now, "MM/dd/yyyy")
+        Dim Data As String = Format(Date.Now, "MM\/dd\/yyyy")
 
         If Me.CzyToNowaOferta = True Then
             'Zaktualizuj numerek oferty
@@ -34,7 +34,7 @@ Partial Public Class frmOferta
                    Replace(txtTelefon.Text, "'", "''") & "','" & _
                    Replace(txtUwagi.Text, "'", "''") & "'," & _
                    IIf(chkAlarm.Checked = True, "1", "0") & ",#" & _
-                   dtpData.Value & "#," & _
+                   Format(dtpData.Value, "MM\/dd\/yyyy") & "#," & _
                    FormatujLiczbeSQL(Me.lblSprzedazNetto.Text) & "," & _
                    FormatujLiczbeSQL(Me.lblSprzedazNettoPoRabacie.Text) & "," & _
                    FormatujLiczbeSQL(Me.lblZakupNetto.Text) & "," & _
@@ -45,7 +45,7 @@ Partial Public Class frmOferta
                 ",status=" & grpStatusy.Tag & ",firma='" & Replace(txtFirma.Text, "'", "''") & "',nazwisko='" & Replace(txtNazwisko.Text, "'", "''") & _
                          "',imie='" & Replace(txtImie.Text, "'", "''") & "',telefon='" & Replace(txtTelefon.Text, "'", "''") & "'," & _
                          "uwagi='" & Replace(txtUwagi.Text, "'", "''") & "',email='" & Replace(txtEmail.Text, "'", "''") & _
-                         "',alarm=" & IIf(chkAlarm.Checked = True, "1", "0") & ",data_alarmu=#" & dtpData.Value & _
+                         "',alarm=" & IIf(chkAlarm.Checked = True, "1", "0") & ",data_alarmu=#" & Format(dtpData.Value, "MM\/dd\/yyyy") & _
                         "#,wartosc=" & FormatujLiczbeSQL(lblSprzedazNetto.Text) & _
                         ",porabacie=" & FormatujLiczbeSQL(lblSprzedazNettoPoRabacie.Text) & _
                         ",jakirabat=" & txtRabatNew.Tag & _

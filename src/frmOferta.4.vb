@@ -216,7 +216,7 @@ Partial Public Class frmOferta
 
 
     Private Sub txtCenaNetto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCenaNetto.TextChanged
-        If txtCenaNetto.Focused Then
+        If txtCenaNetto.Focused AndAlso lvwSpis.SelectedItems.Count > 0 Then
             lvwSpis.SelectedItems(0).SubItems(5).Text = txtCenaNetto.Text
             lblBrutto.Text = Formatuj(Val(txtCenaNetto.Text) * 1.23)
             PrzeliczWiersz()
@@ -226,7 +226,7 @@ Partial Public Class frmOferta
     End Sub
 
     Private Sub nmrIlosc_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nmrIlosc.ValueChanged
-        If nmrIlosc.Focused Then
+        If nmrIlosc.Focused AndAlso lvwSpis.SelectedItems.Count > 0 Then
             lvwSpis.SelectedItems(0).SubItems(3).Text = nmrIlosc.Value
             PrzeliczWiersz()
             PodSumujOferte()
@@ -235,7 +235,7 @@ Partial Public Class frmOferta
     End Sub
 
     Private Sub txtCenaBrutto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCenaBrutto.TextChanged
-        If txtCenaBrutto.Focused Then
+        If txtCenaBrutto.Focused AndAlso lvwSpis.SelectedItems.Count > 0 Then
             lvwSpis.SelectedItems(0).SubItems(5).Text = txtCenaBrutto.Text
             lblNetto.Text = Formatuj(Val(txtCenaBrutto.Text) / 1.23)
             PrzeliczWiersz()
@@ -252,9 +252,9 @@ Partial Public Class frmOferta
         lvwSpis.SelectedItems(0).SubItems(7).Text = Formatuj((Val(lvwSpis.SelectedItems(0).SubItems(3).Text) * Val(lvwSpis.SelectedItems(0).SubItems(4).Text)))
         lvwSpis.SelectedItems(0).SubItems(8).Text = Formatuj((Val(lvwSpis.SelectedItems(0).SubItems(3).Text) * Val(lvwSpis.SelectedItems(0).SubItems(5).Text)))
         lvwSpis.SelectedItems(0).SubItems(9).Text = Formatuj((Val(lvwSpis.SelectedItems(0).SubItems(3).Text) * Val(lvwSpis.SelectedItems(0).SubItems(6).Text)))
-        ' A zero base price would make column 7 zero, so an "x" is shown instead of dividing by
-        ' it.
-        If Val(lvwSpis.SelectedItems(0).SubItems(4).Text) = 0 Then
+        ' A zero base price or quantity makes column 7 zero, so an "x" is shown instead of dividing
+        ' by it.
+        If Val(lvwSpis.SelectedItems(0).SubItems(7).Text) = 0 Then
             lvwSpis.SelectedItems(0).SubItems(10).Text = "x"
         Else
             lvwSpis.SelectedItems(0).SubItems(10).Text = Formatuj(((Val(lvwSpis.SelectedItems(0).SubItems(9).Text) / Val(lvwSpis.SelectedItems(0).SubItems(7).Text)) * 100))
@@ -315,9 +315,10 @@ Partial Public Class frmOferta
             msg = WyslijMaila(rtbEmail.Text, temat, txtEmail.Text, DaneFirmy.Email, DaneFirmy.NadawcaMaila, DaneFirmy.HasloMaila, DaneFirmy.SerwerSMTP, DaneFirmy.Port, DaneFirmy.SSL, False, zalaczniki)
             Dziennik(msg)
             If chkKopiaDoMnie.Checked Then
-                msg = WyslijMaila(rtbEmail.Text, temat, DaneFirmy.Email, DaneFirmy.Email, DaneFirmy.NadawcaMaila, DaneFirmy.HasloMaila, DaneFirmy.SerwerSMTP, DaneFirmy.Port, False, False, "")
+                msg = WyslijMaila(rtbEmail.Text, temat, DaneFirmy.Email, DaneFirmy.Email, DaneFirmy.NadawcaMaila, DaneFirmy.HasloMaila, DaneFirmy.SerwerSMTP, DaneFirmy.Port, DaneFirmy.SSL, False, "")
+                Dziennik(msg)
             End If
-            dataSQL = Format(Date.Now, "MM/dd/yyyy")
+            dataSQL = Format(Date.Now, "MM\/dd\/yyyy")
             sql = "UPDATE oferty_spis SET data_maila=#" & dataSQL & "#,wyslanych_maili=wyslanych_maili+1 WHERE numer=" & TrimStr(PublicznyNumerOferty)
             WykonajSQL(sql)
             ' The counter is raised locally to match the SQL increment without reloading the

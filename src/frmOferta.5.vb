@@ -35,9 +35,9 @@ Partial Public Class frmOferta
         Dim WroclawZrob2 As String
         Dim WymiennikNa2 As String
 
-        ' Holds at most 101 rows and 16 columns. The last subitem column must stay below 15,
-        ' because the Tag goes into column l.
-        Dim Zawartosc(100, ColWKol - 1) As String
+        ' Holds one row per line of the offer and 16 columns. The last subitem column must stay
+        ' below 15, because the Tag goes into column l.
+        Dim Zawartosc(lvwSpis.Items.Count, ColWKol - 1) As String
 
         Dim j As Integer
         Dim k As Integer
@@ -135,7 +135,8 @@ Partial Public Class frmOferta
             ' Only errors raised while starting, such as a malformed address, land in Catch.
             ' Transfer results arrive in OnFileDownloadCompleted1.
             Down1.DownloadFileAsync(New System.Uri(Zrodlo), Archiwum)        ' jedna instrukcja do odpalenie progresu i OnFileDownloadCompleted
-        Catch
+        Catch ex As Exception
+            Dziennik("Blad pobierania  " & ex.Message)
         End Try
     End Sub
     Private Sub OnDownloadProgressChanged1(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)

@@ -20,14 +20,14 @@ Public Class frmPrzegladarka
     Private Sub WczytajPrzegladarke()
 
         ' 1 builds and shows the offer report, 2 shows the single-offer preview, 3 does the same
-        ' and then prints. Any other value leaves the browser empty.
+        ' and prints it once the page has loaded. Any other value leaves the browser empty.
         Select Case PublicznaAkcjaPrzegladarka
 
             Case Is = 1 : Call RaportOfert()
 
             Case Is = 2 : Call PodgladOferty()
 
-            Case Is = 3 : Call PodgladOferty() : webPrzegladarka.Print()
+            Case Is = 3 : Call PodgladOferty()
 
         End Select
 
@@ -173,6 +173,8 @@ Public Class frmPrzegladarka
 
     Private Sub webPrzegladarka_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles webPrzegladarka.DocumentCompleted
 
+        ' The page is printed only once it is in the browser; the timer navigates after Load.
+        If PublicznaAkcjaPrzegladarka = 3 Then webPrzegladarka.Print()
         webPrzegladarka.Refresh()
 
     End Sub

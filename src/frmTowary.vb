@@ -158,7 +158,7 @@ Public Class frmTowary
         kolor = 0
         Try
             ' Each specification line is separated by '?'. A "name:value" line fills both columns,
-            ' and a line without a colon fills only the first. A specification with no '?' shows
+            ' the value keeping any further colons, and a line without a colon fills only the first. A specification with no '?' shows
             ' no rows.
             dotarl = Split(Towar.Specyfikacja, "?")
             If InStr(Towar.Specyfikacja, "?") > 0 Then
@@ -173,7 +173,7 @@ Public Class frmTowary
                             Else
 
 
-                                Dim tab As Array = Split(CStr(linia), ":")
+                                Dim tab As Array = Split(CStr(linia), ":", 2)
                                 Dziennik(" 0 " & tab(0) & " 1 " & tab(1))
 
                                 Dziennik("dlugosc tablicy " & UBound(tab))

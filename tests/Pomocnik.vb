@@ -26,9 +26,10 @@ Public Module Pomocnik
     ''' <summary>
     ''' Runs Cialo on the tests' one UI thread and rethrows what it throws. One thread serves all
     ''' tests, as in the program: Mono's WinForms hands asynchronous results to the first UI thread.
-    ''' The program's default form instances are made anew for each test.
+    ''' The program's default form instances are made anew for each test. Kultura, such as "en-GB",
+    ''' gives Cialo a user's regional settings.
     ''' </summary>
-    Public Sub NaWatkuUI(ByVal Cialo As Action)
+    Public Sub NaWatkuUI(ByVal Cialo As Action, Optional ByVal Kultura As String = "")
         If WatekUI Is Nothing Then
             WatekUI = New Thread(Sub()
                                      For Each Zadanie As Action In Kolejka.GetConsumingEnumerable()
@@ -41,6 +42,8 @@ Public Module Pomocnik
         Dim Blad As ExceptionDispatchInfo = Nothing
         Dim Gotowe As New ManualResetEventSlim()
         Kolejka.Add(Sub()
+                        Dim Wlasna As Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
+                        If Kultura <> "" Then Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Kultura)
                         Try
                             For Each Okno As PropertyInfo In GetType(Oferty.My.MyProject.MyForms).GetProperties()
                                 If GetType(Form).IsAssignableFrom(Okno.PropertyType) Then Okno.SetValue(Okna, Nothing)
@@ -50,6 +53,7 @@ Public Module Pomocnik
                             Blad = ExceptionDispatchInfo.Capture(ex)
                         Finally
                             Kierowca.ZatrzymajWszystkie()
+                            Thread.CurrentThread.CurrentCulture = Wlasna
                             Gotowe.Set()
                         End Try
                     End Sub)

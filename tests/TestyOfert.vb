@@ -26,6 +26,10 @@ Public Class TestyOfert
                       K.Gdy(Of frmIlosci)(Sub(f)
                                               Assert.Equal("320", f.txtCena.Text)
                                               f.nmrIlosc.Value = 2
+                                              Wpisz(f.txtNarzut, "12,5")
+                                              Assert.Equal(CStr(270), f.txtCena.Text)
+                                              Wpisz(f.txtCena, "300,50")
+                                              Assert.Equal({CStr(60.5), CStr(25.21)}, {f.lblZysk.Text, f.lblNarzut.Text})
                                               Wpisz(f.txtCena, "300")
                                               Kliknij(f.cmdOK)
                                           End Sub)
@@ -58,7 +62,7 @@ Public Class TestyOfert
                       Assert.Equal(1.0, CDbl(Wartosc("SELECT ostatnia_oferta FROM setup", "ostatnia_oferta")))
                       Assert.Equal(540.0, CDbl(WartoscMySQL("SELECT porabacie FROM oferty_spis WHERE user=" & Klient & " AND numer=1")))
                       Assert.Equal(2.0, CDbl(WartoscMySQL("SELECT ilosc FROM oferty_detale WHERE user=" & Klient & " AND numer=1 AND towar=101")))
-                  End Sub)
+                  End Sub, "en-GB")
     End Sub
 
     <Fact>
@@ -67,6 +71,8 @@ Public Class TestyOfert
                       NowyKatalog()
                       PobierzDane()
                       DodajOferte(4, "Sklep", 0, "12/01/2026", "", {101, 1, 240, 320}, {105, 1, 520, 699}, {107, 3, 18, 29.9})
+                      Dim Inny As Integer = Zaloguj() + 1
+                      WartoscMySQL("INSERT INTO oferty_spis (user,numer,firma) VALUES (" & Inny & ",4,'Inny sprzedawca')")
                       PublicznyNumerOferty = 4
                       Dim K As New Kierowca
                       K.Gdy(Of frmOferta)(Sub(f)
@@ -92,6 +98,9 @@ Public Class TestyOfert
                                               Assert.Equal("4", Pierwszy.SubItems(3).Text)
                                               Assert.Equal(Formatuj(1200), Pierwszy.SubItems(8).Text)
                                               Assert.Equal(Formatuj(1200 + 699), f.lblSprzedazNetto.Text)
+                                              f.lvwSpis.SelectedItems.Clear()
+                                              Wpisz(f.txtCenaNetto, "310")
+                                              Assert.Equal(Formatuj(1200 + 699), f.lblSprzedazNetto.Text)
                                               Kliknij(f.cmdZamknijZapisz)
                                           End Sub)
                       Okna.frmOferta.ShowDialog()
@@ -100,7 +109,9 @@ Public Class TestyOfert
                       Assert.Equal(300.0, CDbl(RSwew.Fields("cenasprzedazy").Value))
                       Assert.Null(Wartosc("SELECT * FROM oferty_detale WHERE numer=4 AND towar=107", "id"))
                       Assert.Equal(1899.0, CDbl(Wartosc("SELECT wartosc FROM oferty_spis WHERE numer=4", "wartosc")))
-                  End Sub)
+                      Assert.Equal(New Date(2026, 12, 1), CDate(Wartosc("SELECT data_alarmu FROM oferty_spis WHERE numer=4", "data_alarmu")).Date)
+                      Assert.Equal("Inny sprzedawca", WartoscMySQL("SELECT firma FROM oferty_spis WHERE user=" & Inny & " AND numer=4"))
+                  End Sub, "en-GB")
     End Sub
 
     ''' <summary>Each of the four discount modes gives its own total after discount.</summary>
@@ -183,6 +194,10 @@ Public Class TestyOfert
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Clone of an offer with no remarks and no alarm date, delete, and an edit whose new status
+    ''' hides the last offer of the list under the filters.
+    ''' </summary>
     <Fact>
     Public Sub KasowanieIKlonowanieOferty()
         NaWatkuUI(Sub()
@@ -190,6 +205,7 @@ Public Class TestyOfert
                       PobierzDane()
                       DodajOferte(1, "Hotel", 0, "11/02/2026", "", {101, 2, 240, 320})
                       DodajOferte(2, "Apteka", 0, "11/20/2026", "", {105, 1, 520, 699}, {107, 2, 18, 29.9})
+                      WykonajSQL("UPDATE oferty_spis SET uwagi=NULL,alarm=0,data_alarmu=NULL WHERE numer=2")
                       Dim K As New Kierowca
                       K.Gdy(Of frmMain)(Sub(f)
                                             f.lvwSpis.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "2").Selected = True
@@ -201,17 +217,31 @@ Public Class TestyOfert
                                             Kliknij(f.cmdKasujOferte)
                                         End Sub)
                       K.GdyKomunikat(DialogResult.Yes)
-                      K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdZamknij))
+                      K.Gdy(Of frmMain)(Sub(f)
+                                            Assert.Equal({"3", "2"}, f.lvwSpis.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                            f.lvwSpis.Items(1).Selected = True
+                                            Kliknij(f.cmdEdycjaOferty)
+                                        End Sub)
+                      K.Gdy(Of frmOferta)(Sub(f)
+                                              Kliknij(f.cmdStatusOdmowa)
+                                              Kliknij(f.cmdZamknijZapisz)
+                                          End Sub)
+                      K.Gdy(Of frmMain)(Sub(f)
+                                            Assert.Equal({"3"}, f.lvwSpis.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                            Kliknij(f.cmdZamknij)
+                                        End Sub)
                       Okna.frmMain.ShowDialog()
                       K.Zatrzymaj()
                       Assert.Contains("numer 3", K.Komunikaty(0))
                       PolaczzBaza()
+                      Assert.IsType(Of DBNull)(Wartosc("SELECT * FROM oferty_spis WHERE numer=3", "data_alarmu"))
                       Assert.Equal("Apteka", Wartosc("SELECT * FROM oferty_spis WHERE numer=3", "firma"))
                       Assert.Equal(2L, CLng(Wartosc("SELECT count(id) AS ile FROM oferty_detale WHERE numer=3", "ile")))
                       Assert.Equal(3.0, CDbl(Wartosc("SELECT ostatnia_oferta FROM setup", "ostatnia_oferta")))
                       Assert.Null(Wartosc("SELECT * FROM oferty_spis WHERE numer=1", "id"))
                       Assert.Equal(0L, CLng(Wartosc("SELECT count(id) AS ile FROM oferty_detale WHERE numer=1", "ile")))
-                  End Sub)
+                      Assert.Equal(4L, CLng(Wartosc("SELECT status FROM oferty_spis WHERE numer=2", "status")))
+                  End Sub, "en-GB")
     End Sub
 
     <Fact>

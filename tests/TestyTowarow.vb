@@ -46,8 +46,8 @@ Public Class TestyTowarow
                                               Assert.Equal({"REJ-16", "REJ-8"}, Symbole(f))
                                               f.txtSzukaj.Text = "KIP-4"
                                               Wybierz(f, "KIP-400")
-                                              Assert.Equal({"Rozdzielczość", "Obiektyw", "Zasilanie", "Zasięg IR"}, f.lvwSpecyfikacja.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-                                              Assert.Equal("30 m", f.lvwSpecyfikacja.Items(3).SubItems(1).Text)
+                                              Assert.Equal({"Rozdzielczość", "Obiektyw", "Zasilanie", "Nagrywanie", "Zasięg IR"}, f.lvwSpecyfikacja.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                              Assert.Equal({"0:00-24:00", "30 m"}, {f.lvwSpecyfikacja.Items(3).SubItems(1).Text, f.lvwSpecyfikacja.Items(4).SubItems(1).Text})
                                               Assert.True(f.picZdjecie.Visible)
                                               Assert.True(f.picKarta.Visible)
                                               Assert.Equal(Formatuj(380), f.lvwSpis.Items(0).SubItems(3).Text)

@@ -20,7 +20,7 @@ INSERT INTO kategorie (root, tree, nazwa, kolejnosc) VALUES
   ('c', 'ca', 'Zasilacze', 1), ('c', 'cb', 'Przewody', 2);
 INSERT INTO towary (idtowaru, symbol, grupa, nazwa, cenazakupunetto, cenasprzedazynetto, punkty, opisskrocony, specyfikacja, martwy) VALUES
   (101, 'KIP-200', 'aa', 'Kamera IP 2 Mpx', 240.00, 320.00, 5, 'Kamera IP tubowa 2 Mpx', 'Rozdzielczość:2 Mpx?Obiektyw:2.8 mm?Zasilanie:PoE', 0),
-  (102, 'KIP-400', 'aa', 'Kamera IP 4 Mpx', 380.00, 499.00, 8, 'Kamera IP kopułowa 4 Mpx', 'Rozdzielczość:4 Mpx?Obiektyw:2.8 mm?Zasilanie:PoE?Zasięg IR:30 m', 0),
+  (102, 'KIP-400', 'aa', 'Kamera IP 4 Mpx', 380.00, 499.00, 8, 'Kamera IP kopułowa 4 Mpx', 'Rozdzielczość:4 Mpx?Obiektyw:2.8 mm?Zasilanie:PoE?Nagrywanie:0:00-24:00?Zasięg IR:30 m', 0),
   (103, 'KAN-100', 'ab', 'Kamera analogowa 1 Mpx', 95.50, 139.00, 2, 'Kamera analogowa HD 720p', 'Rozdzielczość:1 Mpx?Obiektyw:3.6 mm', 0),
   (104, 'KAN-50', 'ab', 'Kamera analogowa 0,5 Mpx', 60.00, 89.00, 1, 'Model wycofany', '', 1),
   (105, 'REJ-8', 'ba', 'Rejestrator IP 8 kanałów', 520.00, 699.00, 6, 'Rejestrator sieciowy 8 kanałów', 'Kanały:8?Dyski:1 x SATA', 0),

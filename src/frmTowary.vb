@@ -158,8 +158,8 @@ Public Class frmTowary
         kolor = 0
         Try
             ' Each specification line is separated by '?'. A "name:value" line fills both columns,
-            ' the value keeping any further colons, and a line without a colon fills only the first. A specification with no '?' shows
-            ' no rows.
+            ' the value keeping any further colons, and a line without a colon fills only the
+            ' first. A specification with no '?' shows no rows.
             dotarl = Split(Towar.Specyfikacja, "?")
             If InStr(Towar.Specyfikacja, "?") > 0 Then
                 If UBound(dotarl) > 0 Then

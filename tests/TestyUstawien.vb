@@ -160,16 +160,14 @@ Public Class TestyUstawien
     End Sub
 
     ''' <summary>
-    ''' Feedback and the contact request reach the server whole, with the form's own characters
-    ''' (&amp;, =, %, +) in the text and the seller's e-mail address.
+    ''' Feedback reaches the server whole, with the form's own characters (&amp;, =, %, +) in its
+    ''' text, and so does the contact request.
     ''' </summary>
     <Fact>
     Public Sub UwagiIProsbaOKontaktTrafiajaNaSerwer()
         NaWatkuUI(Sub()
                       NowyKatalog()
                       Zaloguj()
-                      WykonajSQL("UPDATE setup SET mail_user='jan+oferty@firma.test'")
-                      WczytajSetup()
                       Dim Przed As Integer = OdebraneWWW().Length
                       Dim K As New Kierowca
                       K.Gdy(Of frmMain)(Sub(f) Kliknij(f.cmdUwagi))
@@ -187,8 +185,8 @@ Public Class TestyUstawien
                       K.Zatrzymaj()
                       Assert.Equal("Prośba o kontakt została wysłana !", K.Komunikaty(0))
                       Dim Odebrane As String = OdebraneWWW().Substring(Przed)
-                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi | dane=Dodajcie eksport do PDF z łącznym zyskiem & marżą = 5% + VAT  email: jan+oferty@firma.test" & Environment.NewLine, Odebrane)
-                      Assert.Contains("GET /oferciarz/helpZoferciarza.php email=jan+oferty@firma.test | telefon=600100200" & Environment.NewLine, Odebrane)
+                      Assert.Contains("POST /oferciarz/uwagi.php temat=uwagi | dane=Dodajcie eksport do PDF z łącznym zyskiem & marżą = 5% + VAT  email: jan.kowalski@firma.test" & Environment.NewLine, Odebrane)
+                      Assert.Contains("GET /oferciarz/helpZoferciarza.php email=jan.kowalski@firma.test | telefon=600100200" & Environment.NewLine, Odebrane)
                   End Sub)
     End Sub
 

@@ -101,12 +101,10 @@ Public Class frmTowary
             Me.Close()
             Exit Sub
         End If
-        '100047
         Dziennik(lvwSpis.SelectedItems(0).Text)
         Dziennik(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString)
         ' Sub-item 1 is the id column.
         Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
-        '100048
         Towar.CenaDetalNetto = Math.Round(Val(Replace(RS.Fields("cenasprzedazynetto").Value.ToString, ",", ".")), 2)
         Towar.CenaHurtNetto = Math.Round(Val(Replace(RS.Fields("cenazakupunetto").Value.ToString, ",", ".")), 2)
 
@@ -204,7 +202,6 @@ Public Class frmTowary
         cmdKategoria.Tag = Towar.Kategoria
 
 
-        '100045
         picZdjecie.Visible = False
         Try
             ' Dir returns an empty string for a missing file, so Load is only tried for files that
@@ -217,7 +214,6 @@ Public Class frmTowary
             picZdjecie.Visible = False
         End Try
 
-        '100045
         picKarta.Visible = False
         Try
             If Len(Dir(Towar.KartaKatalogowa)) > 0 Then
@@ -236,9 +232,7 @@ Public Class frmTowary
     End Sub
 
     Private Sub lvwSpis_DoubleClick(sender As System.Object, e As System.EventArgs) Handles lvwSpis.DoubleClick
-        '100047
         Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
-        '100048
         WpiszTowar()
         Me.Close()
 
@@ -246,9 +240,7 @@ Public Class frmTowary
 
     Private Sub lvwSpis_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles lvwSpis.KeyDown
         If e.KeyCode = Keys.Enter AndAlso lvwSpis.SelectedItems.Count > 0 Then
-            '100047
             Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
-            '100048
             WpiszTowar()
             Me.Close()
         End If
@@ -324,7 +316,6 @@ Public Class frmTowary
     Private Sub WczytajSpis()
         Dim Z As String, X As String, Licznik As Integer, item As ListViewItem
         Dim T As New clsTowar
-        '100046
         Z = "SELECT * FROM towary WHERE martwy=0 "
 
 

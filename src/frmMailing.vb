@@ -58,11 +58,11 @@ Public Class frmMailing
 
     Private Sub lvwSpis_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
-            UsunOferte()
+            UsunMaila()
         End If
     End Sub
 
-    Private Sub UsunOferte()
+    Private Sub UsunMaila()
         Dim SQL As String
 
         If lvwSpis.SelectedItems.Count = 0 Then
@@ -101,7 +101,7 @@ Public Class frmMailing
     End Sub
 
     Private Sub cmdKasowanie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKasowanie.Click
-        UsunOferte()
+        UsunMaila()
     End Sub
 
     Private Sub cmdDodaj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDodaj.Click
@@ -125,53 +125,51 @@ Public Class frmMailing
 
     Private Sub cmdImportujDane_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportujDane.Click
         Dim SQL As String
-        Dim wers As String
         Dim Wiersz As String
-        Dim NoweMaile As String
-        Dim StareMaile As String
-        Dim Wsio As Double
-        Dim Wagr As Double
-        Dim Wsioavg As Double
-        Dim Husired As Double
+        Dim NiepoprawneMaile As String
+        Dim IstniejaceMaile As String
+        Dim Wszystkich As Double
+        Dim Niepoprawnych As Double
+        Dim Dodanych As Double
+        Dim Istniejacych As Double
 
-        StareMaile = ""
-        NoweMaile = ""
+        IstniejaceMaile = ""
+        NiepoprawneMaile = ""
         rtbKoment.Text = ""
 
         For Each Wiersz In rtbImport.Lines
-            wers = Wiersz
-            If Len(wers) > 0 Then
-                Wsio = Wsio + 1
-                If IsValidEmail(wers) Then
-                    SQL = "SELECT id FROM baza_maile WHERE mail='" & Replace(wers, "'", "''") & "'"
+            If Len(Wiersz) > 0 Then
+                Wszystkich = Wszystkich + 1
+                If IsValidEmail(Wiersz) Then
+                    SQL = "SELECT id FROM baza_maile WHERE mail='" & Replace(Wiersz, "'", "''") & "'"
                     OtworzRS(SQL)
                     If RS.EOF Then
-                        SQL = "INSERT INTO baza_maile (mail) VALUES ('" & Replace(wers, "'", "''") & "')"
+                        SQL = "INSERT INTO baza_maile (mail) VALUES ('" & Replace(Wiersz, "'", "''") & "')"
                         WykonajSQL(SQL)
                     Else
-                        StareMaile = StareMaile & wers & vbNewLine
-                        Husired = Husired + 1
+                        IstniejaceMaile = IstniejaceMaile & Wiersz & vbNewLine
+                        Istniejacych = Istniejacych + 1
                     End If
                 Else
-                    NoweMaile = NoweMaile & wers & vbNewLine
-                    Wagr = Wagr + 1
+                    NiepoprawneMaile = NiepoprawneMaile & Wiersz & vbNewLine
+                    Niepoprawnych = Niepoprawnych + 1
                 End If
             End If
         Next Wiersz
 
-        Dziennik("Znaleziono rekordow: " & vbTab & vbTab & vbTab & Wsio)
-        Wsioavg = Wsio - Husired - Wagr
-        Dziennik("Dodanych do bazy: " & vbTab & vbTab & vbTab & Wsioavg)
-        Dziennik("Istniejących już w bazie: " & vbTab & vbTab & vbTab & Husired)
-        Dziennik("Niepoprawnych maili: " & vbTab & vbTab & vbTab & Wagr)
+        Dziennik("Znaleziono rekordow: " & vbTab & vbTab & vbTab & Wszystkich)
+        Dodanych = Wszystkich - Istniejacych - Niepoprawnych
+        Dziennik("Dodanych do bazy: " & vbTab & vbTab & vbTab & Dodanych)
+        Dziennik("Istniejących już w bazie: " & vbTab & vbTab & vbTab & Istniejacych)
+        Dziennik("Niepoprawnych maili: " & vbTab & vbTab & vbTab & Niepoprawnych)
 
-        If Wagr > 0 Then
+        If Niepoprawnych > 0 Then
             Dziennik("Błędne adresy zostały ponownie umieszczone")
             Dziennik("w polu importu, popraw je i zaimportuj ponownie")
-            rtbImport.Text = NoweMaile
+            rtbImport.Text = NiepoprawneMaile
         End If
 
-        If Wsioavg > 0 Then
+        If Dodanych > 0 Then
             WczytajSpis()
         End If
     End Sub
@@ -214,9 +212,9 @@ Public Class frmMailing
 
         Dim SQL As String
 
-        Dim Wsio As Double
-        Dim Wok As Double
-        Dim WBlad As Double
+        Dim Wszystkich As Double
+        Dim Wyslanych As Double
+        Dim Bledow As Double
 
         If DaneFirmy.SPAMSprawdzoneParametryMaila = 0 Then
             MsgBox("Proszę wpisać w ustawieniach dane dotyczące konta mailowego do wysyłki masowej.")
@@ -235,13 +233,13 @@ Public Class frmMailing
         SQL = "SELECT * FROM baza_maile WHERE isnull(data)"
         OtworzRS(SQL)
 
-        Wsio = 0
+        Wszystkich = 0
         Do While Not RS.EOF
             gdzie = RS.Fields("mail").Value.ToString
             id = RS.Fields("id").Value.ToString
-            Wsio = Wsio + 1
+            Wszystkich = Wszystkich + 1
 
-            Infa = Wsio & vbTab & Date.Now & vbTab & "wysylka do : " & gdzie
+            Infa = Wszystkich & vbTab & Date.Now & vbTab & "wysylka do : " & gdzie
 
             Tresc = PodmienWartosciSzczegolne(Tresc1, gdzie)
 
@@ -249,19 +247,19 @@ Public Class frmMailing
                 Infa = Infa & " ... wysłany "
                 SQL = "UPDATE baza_maile SET data=#" & Format(Date.Today, "MM\/dd\/yyyy") & "# WHERE id=" & id
                 WykonajSQL(SQL)
-                Wok = Wok + 1
+                Wyslanych = Wyslanych + 1
             Else
                 Infa = Infa & " ... błąd w wysyłce"
-                WBlad = WBlad + 1
+                Bledow = Bledow + 1
             End If
 
             DziennikWidoczny(Infa)
             RS.MoveNext()
         Loop
 
-        DziennikWidoczny("Maili do wysylki w bazie: " & Wsio)
-        DziennikWidoczny("Maili skutecznie wysłanych: " & Wok)
-        DziennikWidoczny("Błędów: " & WBlad)
+        DziennikWidoczny("Maili do wysylki w bazie: " & Wszystkich)
+        DziennikWidoczny("Maili skutecznie wysłanych: " & Wyslanych)
+        DziennikWidoczny("Błędów: " & Bledow)
         DziennikWidoczny("wysylka zakonczona")
 
         RS.Close()
@@ -271,15 +269,15 @@ Public Class frmMailing
     End Sub
 
     Private Function PodmienWartosciSzczegolne(ByVal Tresc As String, ByVal Adres As String) As String
-        Dim gg0 As String
-        Dim gg1 As String
-        Dim gg5 As String
+        Dim Kod As String
+        Dim Link As String
+        Dim Wynik As String
 
-        gg0 = Zakoduj(Adres & "/" & DaneFirmy.Email)
-        gg1 = "http://www.offer-templates.example/oferciarz/contact_request_mailing.php?id=" & gg0
-        gg5 = Replace(Tresc, "xxxKONTAKTKLIENTxxx", gg1)
+        Kod = Zakoduj(Adres & "/" & DaneFirmy.Email)
+        Link = "http://www.offer-templates.example/oferciarz/contact_request_mailing.php?id=" & Kod
+        Wynik = Replace(Tresc, "xxxKONTAKTKLIENTxxx", Link)
 
-        Return gg5
+        Return Wynik
     End Function
 
     Private Sub DziennikWidoczny(ByVal Tekst As String)

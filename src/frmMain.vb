@@ -133,10 +133,10 @@ Public Class frmMain
         Do While RS.EOF = False
             it = lvwSpis.Items.Add(RS.Fields("numer").Value.ToString)
 
-            Dim PorabacieLiczba, ZakupLiczba, ZysukLiczba As Double
+            Dim PorabacieLiczba, ZakupLiczba, ZyskLiczba As Double
             PorabacieLiczba = valPR(RS.Fields("porabacie").Value)
             ZakupLiczba = valPR(RS.Fields("zakup").Value)
-            ZysukLiczba = PorabacieLiczba - ZakupLiczba
+            ZyskLiczba = PorabacieLiczba - ZakupLiczba
 
             it.SubItems.Add(Format(RS.Fields("data_sporzadzenia").Value, "dd-MM-yyy"))
             it.SubItems.Add(TekstCzyPusty(RS.Fields("firma").Value.ToString) & TekstCzyPusty(RS.Fields("imie").Value.ToString) & TekstCzyPusty(RS.Fields("nazwisko").Value.ToString))
@@ -144,7 +144,7 @@ Public Class frmMain
             it.SubItems.Add(RS.Fields("telefon").Value.ToString)
             it.SubItems.Add(Formatuj(PorabacieLiczba))
             it.SubItems.Add(Formatuj(ZakupLiczba))
-            it.SubItems.Add(Formatuj(ZysukLiczba))
+            it.SubItems.Add(Formatuj(ZyskLiczba))
             it.Tag = RS.Fields("numer").Value.ToString
 
             If RS.Fields("alarm").Value.ToString = "1" Then

@@ -118,8 +118,8 @@ Partial Public Class frmOferta
     End Sub
 
     Private Sub ZapytajoIlosciCene()
-        IloscCena.Ilosc = 1         ' Ustawiajac warŁĂ¬ci startowe upewniamy si‹,
-        IloscCena.Cena = Towar.CenaDetalNetto   ' Še sterownik nie u¿yje wartoœci sprzed poprzedniego uruchomienia
+        IloscCena.Ilosc = 1         ' Ustawiajac wartości startowe upewniamy się,
+        IloscCena.Cena = Towar.CenaDetalNetto   ' że sterownik nie użyje wartości sprzed poprzedniego uruchomienia
         frmIlosci.ShowDialog()
         ' Clearing the default instance makes the next access create a new form.
         frmIlosci = Nothing
@@ -351,9 +351,9 @@ Partial Public Class frmOferta
         Dim pobrane As String
         Dim PART1 As String
         Dim wiersze_towarow As String
-        Dim PART2 As String
-        Dim wiersze_towarow_2 As String
         Dim PART3 As String
+        Dim wiersze_towarow_2 As String
+        Dim PART5 As String
         Dim linia As String
         Dim Kontakt As String
 
@@ -362,9 +362,9 @@ Partial Public Class frmOferta
         ' footer.
         PART1 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART1BEGINxxx", "xxxPART1ENDxxx")
         wiersze_towarow = PobierzFragment(PublicznyPlikSzablonu, "xxxPART2BEGINxxx", "xxxPART2ENDxxx")
-        PART2 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART3BEGINxxx", "xxxPART3ENDxxx")
+        PART3 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART3BEGINxxx", "xxxPART3ENDxxx")
         wiersze_towarow_2 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART4BEGINxxx", "xxxPART4ENDxxx")
-        PART3 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
+        PART5 = PobierzFragment(PublicznyPlikSzablonu, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
         ' Sprawdz czy mamy komu wysylac...
         If Len(txtFirma.Text & txtImie.Text & txtNazwisko.Text) = 0 Then
             PART1 = Replace(PART1, "xxxOFERTAxxx", "")
@@ -387,7 +387,7 @@ Partial Public Class frmOferta
             tresc = tresc & pobrane
         Next
 
-        tresc = tresc & PART2
+        tresc = tresc & PART3
 
         For Each li In lvwSpisKontrolka.Items
             linia = wiersze_towarow_2
@@ -398,32 +398,32 @@ Partial Public Class frmOferta
             tresc = tresc & linia
         Next
 
-        PART3 = Replace(PART3, "xxxRNETxxx", lblSprzedazNetto.Text)
+        PART5 = Replace(PART5, "xxxRNETxxx", lblSprzedazNetto.Text)
         ' With no discount, only the class name changes. The xxxRABATxxx and xxxPORABACIExxx
         ' markers are left in the text.
         If Val(lblRabatNetto.Text) = 0 Then
-            PART3 = Replace(PART3, "xxxVISIBLERABATxxx", "rabatNOVisible")
+            PART5 = Replace(PART5, "xxxVISIBLERABATxxx", "rabatNOVisible")
         Else
-            PART3 = Replace(PART3, "xxxVISIBLERABATxxx", "rabatVisible")
-            PART3 = Replace(PART3, "xxxRABATxxx", lblRabatNetto.Text)
-            PART3 = Replace(PART3, "xxxPORABACIExxx", lblSprzedazNettoPoRabacie.Text)
+            PART5 = Replace(PART5, "xxxVISIBLERABATxxx", "rabatVisible")
+            PART5 = Replace(PART5, "xxxRABATxxx", lblRabatNetto.Text)
+            PART5 = Replace(PART5, "xxxPORABACIExxx", lblSprzedazNettoPoRabacie.Text)
         End If
-        PART3 = Replace(PART3, "xxxRBRUxxx", lblSprzedazBruttoPoRabacie.Text)
-        PART3 = Replace(PART3, "xxxSPRZEDAWCAxxx", DaneFirmy.Nazwa & "<br>" & DaneFirmy.Imie & " " & DaneFirmy.Nazwisko)
-        PART3 = Replace(PART3, "xxxEMAILxxx", DaneFirmy.Email)
-        PART3 = Replace(PART3, "xxxTELEFONxxx", DaneFirmy.Telefon)
-        PART3 = Replace(PART3, "xxxWWWxxx", DaneFirmy.www)
+        PART5 = Replace(PART5, "xxxRBRUxxx", lblSprzedazBruttoPoRabacie.Text)
+        PART5 = Replace(PART5, "xxxSPRZEDAWCAxxx", DaneFirmy.Nazwa & "<br>" & DaneFirmy.Imie & " " & DaneFirmy.Nazwisko)
+        PART5 = Replace(PART5, "xxxEMAILxxx", DaneFirmy.Email)
+        PART5 = Replace(PART5, "xxxTELEFONxxx", DaneFirmy.Telefon)
+        PART5 = Replace(PART5, "xxxWWWxxx", DaneFirmy.www)
         ' The contact id combines the offer number and the seller address, then passes through
         ' Zakoduj.
         Kontakt = TrimStr(PublicznyNumerOferty) & "/" & DaneFirmy.Email
         Kontakt = Zakoduj(Kontakt)
         Kontakt = "http://www.kontakt-oferty.example/oferciarz/contact_request.php?id=" & Kontakt
-        PART3 = Replace(PART3, "xxxKONTAKTxxx", Kontakt)
-        tresc = tresc & PART3
+        PART5 = Replace(PART5, "xxxKONTAKTxxx", Kontakt)
+        tresc = tresc & PART5
         GenerujOferte = tresc
     End Function
 
-    Function md5(ByVal ciag As String) As String
+    Function SkrotSHA1(ByVal ciag As String) As String
         ' This returns the SHA-1 hash of the ASCII bytes as lowercase hex, which is 20 bytes or 40
         ' characters.
         Dim Csp As New SHA1Cng
@@ -436,13 +436,11 @@ Partial Public Class frmOferta
         Dim ByteHash() As Byte = Csp.ComputeHash(ByteSourceText)
 
         Dim tmpHash As String = ""
-        For Each cahr As Byte In ByteHash
-            tmpHash = tmpHash + cahr.ToString("x2")
+        For Each bajt As Byte In ByteHash
+            tmpHash = tmpHash + bajt.ToString("x2")
         Next
-        Dim ook As String
-        ook = tmpHash.ToString
 
-        Return ook
+        Return tmpHash
     End Function
 
     Private Sub lvwSpis_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvwSpis.KeyDown

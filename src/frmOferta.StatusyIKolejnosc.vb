@@ -30,9 +30,9 @@ Partial Public Class frmOferta
 
         Const ColWKol = 16
         Dim LB As ListViewItem
-        Dim WroclawZrob As String
+        Dim Wymieniany As String
         Dim Wymiennik As String
-        Dim WroclawZrob2 As String
+        Dim Wymieniany2 As String
         Dim WymiennikNa2 As String
 
         ' Holds one row per line of the offer and 16 columns. The last subitem column must stay
@@ -75,9 +75,9 @@ Partial Public Class frmOferta
                 Exit Sub
             End If
 
-            WroclawZrob = lvwSpis.SelectedItems(0).Index
+            Wymieniany = lvwSpis.SelectedItems(0).Index
             Wymiennik = lvwSpis.SelectedItems(0).Index - 1
-            WroclawZrob2 = lvwSpis.SelectedItems(0).Index - 1
+            Wymieniany2 = lvwSpis.SelectedItems(0).Index - 1
             WymiennikNa2 = lvwSpis.SelectedItems(0).Index
 
             ' Selection follows the moved line to its new index.
@@ -87,9 +87,9 @@ Partial Public Class frmOferta
             If lvwSpis.SelectedItems(0).Index = j - 1 Then
                 Exit Sub
             End If
-            WroclawZrob = lvwSpis.SelectedItems(0).Index
+            Wymieniany = lvwSpis.SelectedItems(0).Index
             Wymiennik = lvwSpis.SelectedItems(0).Index + 1
-            WroclawZrob2 = lvwSpis.SelectedItems(0).Index + 1
+            Wymieniany2 = lvwSpis.SelectedItems(0).Index + 1
             WymiennikNa2 = lvwSpis.SelectedItems(0).Index
 
             jDoZam = lvwSpis.SelectedItems(0).Index + 1
@@ -97,9 +97,9 @@ Partial Public Class frmOferta
 
         lvwSpis.Items.Clear()
 
-        Dziennik("Wymien1z   " & (WroclawZrob))
+        Dziennik("Wymien1z   " & (Wymieniany))
         Dziennik("Wymien1Na  " & (Wymiennik))
-        Dziennik("Wymien2z   " & (WroclawZrob2))
+        Dziennik("Wymien2z   " & (Wymieniany2))
         Dziennik("Wymien2Na  " & (WymiennikNa2))
 
         For w = 0 To j - 1
@@ -107,8 +107,8 @@ Partial Public Class frmOferta
             Wymiennik2 = w
             ' The strings convert to numbers here. With index 3 moving up, row 3 takes stored row
             ' 2 and row 2 takes stored row 3.
-            If w = WroclawZrob Then Wymiennik2 = Wymiennik
-            If w = WroclawZrob2 Then Wymiennik2 = WymiennikNa2
+            If w = Wymieniany Then Wymiennik2 = Wymiennik
+            If w = Wymieniany2 Then Wymiennik2 = WymiennikNa2
             Dziennik("i  " & w)
             Dziennik("Wymiennik  " & Wymiennik2)
 
@@ -143,19 +143,19 @@ Partial Public Class frmOferta
 
     End Sub
     Private Sub OnFileDownloadCompleted1(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-        Dim Komu As String
+        Dim Komunikat As String
         ' Cancellation is checked before Error.
         If e.Cancelled = True Then
-            Komu = "Przerwano "
+            Komunikat = "Przerwano "
 
         ElseIf Not (e.Error Is Nothing) Then
 
-            Komu = "Blad pobierania  "
+            Komunikat = "Blad pobierania  "
 
         Else
-            Komu = "Pobieranie zakończone"
+            Komunikat = "Pobieranie zakończone"
         End If
-        Dziennik(Komu)
+        Dziennik(Komunikat)
 
     End Sub
     Private Sub tmrZaciagnijPlik_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrZaciagnijPlik.Tick

@@ -41,7 +41,7 @@ Partial Public Class frmOferta
 
   Private Sub DaneOferty()
 
-    Dim CenaZakupu_Pojedyncza, rabat_brutto As Double
+    Dim rabat_netto, rabat_brutto As Double
     Dim Sql1 As String
 
     Sql1 = "SELECT * FROM oferty_spis WHERE numer=" & TrimStr(PublicznyNumerOferty)
@@ -50,13 +50,13 @@ Partial Public Class frmOferta
     ' Dane Firmy
     ' ----------
 
-    CenaZakupu_Pojedyncza = Val(RS.Fields("wartosc").Value) - Val(RS.Fields("porabacie").Value)
-    rabat_brutto = Zaokr(CenaZakupu_Pojedyncza * 1.23)
+    rabat_netto = Val(RS.Fields("wartosc").Value) - Val(RS.Fields("porabacie").Value)
+    rabat_brutto = Zaokr(rabat_netto * 1.23)
 
     lblSprzedazNetto.Text = Formatuj(RS.Fields("wartosc").Value)
     lblSprzedazBrutto.Text = Formatuj(Val(lblSprzedazNetto.Text) * 1.23)
 
-    lblRabatNetto.Text = Formatuj(CenaZakupu_Pojedyncza)
+    lblRabatNetto.Text = Formatuj(rabat_netto)
     lblRabatBrutto.Text = Formatuj(rabat_brutto)
 
     txtFirma.Text = RS.Fields("firma").Value.ToString
@@ -227,8 +227,8 @@ Partial Public Class frmOferta
     Dim Rabat As Double
     Dim Rabat_Brutto As Double
     Dim Rabat_procentowy As Double
-    Dim RabatPoRabacieNetto As Double
-    Dim RabatPoRabacieBrutto As Double
+    Dim ZyskPoRabacieNetto As Double
+    Dim ZyskPoRabacieBrutto As Double
 
     'dla danego kodu
     Dim PosItem As ListViewItem
@@ -264,15 +264,15 @@ Partial Public Class frmOferta
     Rabat = ZrobLiczbe(lblRabatNetto.Text)
     Rabat_Brutto = ZrobLiczbe(Rabat * 1.23)
 
-    RabatPoRabacieNetto = ZyskNetto_Suma - Rabat
-    RabatPoRabacieBrutto = ZyskBrutto_Suma - Rabat_Brutto
+    ZyskPoRabacieNetto = ZyskNetto_Suma - Rabat
+    ZyskPoRabacieBrutto = ZyskBrutto_Suma - Rabat_Brutto
 
     lblZakupNetto.Text = Formatuj(CenaZakupu_Suma)
     lblZakupBrutto.Text = Formatuj(CenaZakupuBrutto_Suma)
     lblSprzedazNetto.Text = Formatuj(CenaSprzedazy_Suma)
     lblSprzedazBrutto.Text = Formatuj(CenaSprzedazyBrutto_Suma)
-    lblZyskPoRabacieNetto.Text = Formatuj(RabatPoRabacieNetto)
-    lblZyskPoRabacieBrutto.Text = Formatuj(RabatPoRabacieBrutto)
+    lblZyskPoRabacieNetto.Text = Formatuj(ZyskPoRabacieNetto)
+    lblZyskPoRabacieBrutto.Text = Formatuj(ZyskPoRabacieBrutto)
     lblZyskNetto.Text = Formatuj(ZyskNetto_Suma)
     lblZyskBrutto.Text = Formatuj(ZyskBrutto_Suma)
     lblSprzedazNettoPoRabacie.Text = Formatuj(valPR(lblSprzedazNetto.Text) - valPR(lblRabatNetto.Text))

@@ -43,21 +43,21 @@ Public Class frmPrzegladarka
 
     Private Sub RaportOfert()
 
-        Dim KodHTML, ZK, CZ As String
+        Dim KodHTML, Ikona, Stopka As String
         Dim Licznik As Integer
 
         KodHTML = OdczytajzPliku("c:/PelveRex_oferty/pictures/raport_ofert.htm")
 
         'Żądanie pierwszej tabeli ofert
         Dim Szablon, AlternatywnySzablon, FrSzabH, FrSzabT As String
-        Dim pStat As Double
+        Dim pSprzedaz As Double
 
         'Pobierz fragmenty szablonów
         FrSzabH = PobierzFragment(KodHTML, "xxxPART1BEGINxxx", "xxxPART1ENDxxx")
         FrSzabT = PobierzFragment(KodHTML, "xxxPART2BEGINxxx", "xxxPART2ENDxxx")
         Szablon = PobierzFragment(KodHTML, "xxxPART3BEGINxxx", "xxxPART3ENDxxx")
         AlternatywnySzablon = PobierzFragment(KodHTML, "xxxPART4BEGINxxx", "xxxPART4ENDxxx")
-        CZ = PobierzFragment(KodHTML, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
+        Stopka = PobierzFragment(KodHTML, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
 
         KodHTML = FrSzabH
 
@@ -82,12 +82,12 @@ Public Class frmPrzegladarka
             End If
 
             'zwraca status
-            ZK = CStr(Val(RS.Fields("status").Value.ToString()))
+            Ikona = CStr(Val(RS.Fields("status").Value.ToString()))
 
             'zwraca ikonkę
-            ZK = "<img src='http://www.pelverex.pl/oferciarz/" & ZK & ".png ' width=20 height=20 border=0 alt=''>"
+            Ikona = "<img src='http://www.pelverex.pl/oferciarz/" & Ikona & ".png ' width=20 height=20 border=0 alt=''>"
 
-            pStat = Val(RS.Fields("porabacie").Value)
+            pSprzedaz = Val(RS.Fields("porabacie").Value)
 
             Dim pZam As Double
             pZam = Val(RS.Fields("zakup").Value)
@@ -95,14 +95,14 @@ Public Class frmPrzegladarka
             Dim pMarz As Double
             ' The margin is the discounted price minus the purchase cost, for example 1200 - 900 =
             ' 300.
-            pMarz = pStat - pZam
+            pMarz = pSprzedaz - pZam
 
-            Call Ptd(CStr(Zaokr(pStat)))
+            Call Ptd(CStr(Zaokr(pSprzedaz)))
             Call Ptd(CStr(Zaokr(pZam)))
             Call Ptd(CStr(Zaokr(pMarz)))
 
             'podmiana pola
-            Szablon1 = Replace(Szablon1, "xxxIKONAxxx", ZK)
+            Szablon1 = Replace(Szablon1, "xxxIKONAxxx", Ikona)
 
             ' HtmlEncode keeps text from the database from being read as markup.
             Szablon1 = Replace(Szablon1, "xxxA1xxx", System.Net.WebUtility.HtmlEncode(RS.Fields("numer").Value.ToString()) & "&nbsp")
@@ -111,7 +111,7 @@ Public Class frmPrzegladarka
             Szablon1 = Replace(Szablon1, "xxxA3xxx", TekstCzyPusty(System.Net.WebUtility.HtmlEncode(RS.Fields("firma").Value.ToString())) & TekstCzyPusty(System.Net.WebUtility.HtmlEncode(RS.Fields("imie").Value.ToString())) & TekstCzyPusty(System.Net.WebUtility.HtmlEncode(RS.Fields("nazwisko").Value.ToString())) & "&nbsp")
             Szablon1 = Replace(Szablon1, "xxxA4xxx", System.Net.WebUtility.HtmlEncode(RS.Fields("email").Value.ToString()) & "&nbsp")
             Szablon1 = Replace(Szablon1, "xxxA5xxx", System.Net.WebUtility.HtmlEncode(RS.Fields("telefon").Value.ToString()) & "&nbsp")
-            Szablon1 = Replace(Szablon1, "xxxA6xxx", Formatuj(pStat) & "&nbsp")
+            Szablon1 = Replace(Szablon1, "xxxA6xxx", Formatuj(pSprzedaz) & "&nbsp")
 
             KodHTML = KodHTML & Szablon1
 
@@ -123,7 +123,7 @@ Public Class frmPrzegladarka
 
         ' This closes the table after the last row, then adds the PART5 fragment.
         KodHTML = KodHTML & "</table><br><br>"
-        KodHTML = KodHTML & CZ
+        KodHTML = KodHTML & Stopka
 
         rtb.Text = KodHTML
 

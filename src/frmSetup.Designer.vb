@@ -61,7 +61,7 @@ Partial Class frmSetup
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtMailHaslo = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.cmaNadawcatoNazwisko = New System.Windows.Forms.Button()
+        Me.cmdNadawcaToNazwisko = New System.Windows.Forms.Button()
         Me.cmdNadawcaToFirma = New System.Windows.Forms.Button()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtNazwaNadawcy = New System.Windows.Forms.TextBox()
@@ -342,7 +342,7 @@ Partial Class frmSetup
         Me.GroupBox2.Controls.Add(Me.Label10)
         Me.GroupBox2.Controls.Add(Me.txtMailHaslo)
         Me.GroupBox2.Controls.Add(Me.Label8)
-        Me.GroupBox2.Controls.Add(Me.cmaNadawcatoNazwisko)
+        Me.GroupBox2.Controls.Add(Me.cmdNadawcaToNazwisko)
         Me.GroupBox2.Controls.Add(Me.cmdNadawcaToFirma)
         Me.GroupBox2.Controls.Add(Me.Label7)
         Me.GroupBox2.Controls.Add(Me.txtNazwaNadawcy)
@@ -492,14 +492,14 @@ Partial Class frmSetup
         Me.Label8.Text = "hasło konta mailowego"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'cmaNadawcatoNazwisko
+        'cmdNadawcaToNazwisko
         '
-        Me.cmaNadawcatoNazwisko.Location = New System.Drawing.Point(287, 91)
-        Me.cmaNadawcatoNazwisko.Name = "cmaNadawcatoNazwisko"
-        Me.cmaNadawcatoNazwisko.Size = New System.Drawing.Size(149, 24)
-        Me.cmaNadawcatoNazwisko.TabIndex = 11
-        Me.cmaNadawcatoNazwisko.Text = "użyj imienia i nazwiska"
-        Me.cmaNadawcatoNazwisko.UseVisualStyleBackColor = True
+        Me.cmdNadawcaToNazwisko.Location = New System.Drawing.Point(287, 91)
+        Me.cmdNadawcaToNazwisko.Name = "cmdNadawcaToNazwisko"
+        Me.cmdNadawcaToNazwisko.Size = New System.Drawing.Size(149, 24)
+        Me.cmdNadawcaToNazwisko.TabIndex = 11
+        Me.cmdNadawcaToNazwisko.Text = "użyj imienia i nazwiska"
+        Me.cmdNadawcaToNazwisko.UseVisualStyleBackColor = True
         '
         'cmdNadawcaToFirma
         '
@@ -840,7 +840,7 @@ Partial Class frmSetup
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents txtMailHaslo As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents cmaNadawcatoNazwisko As System.Windows.Forms.Button
+    Friend WithEvents cmdNadawcaToNazwisko As System.Windows.Forms.Button
     Friend WithEvents cmdNadawcaToFirma As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents txtNazwaNadawcy As System.Windows.Forms.TextBox

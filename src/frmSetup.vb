@@ -75,7 +75,7 @@ Public Class frmSetup
         ZapiszZmianeParametrowMaila()
     End Sub
 
-    Private Sub cmaNadawcatoNazwisko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmaNadawcatoNazwisko.Click
+    Private Sub cmaNadawcatoNazwisko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNadawcaToNazwisko.Click
         txtNazwaNadawcy.Text = txtImie.Text & " " & txtNazwisko.Text
         ZapiszZmianeParametrowMaila()
     End Sub
@@ -85,7 +85,7 @@ Public Class frmSetup
     End Sub
 
     Private Sub cmdZamknij_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZamknij.Click
-        Dim maxid, LiczbaIstniejacychOfert As Double
+        Dim maxid, NumerOstatniejOferty As Double
         Dim sql As String
 
         ' Sprawdzam czy nie ma potrzeby wyslania maila testowego po zmianie parametrow pocztowych   ===========
@@ -102,7 +102,7 @@ Public Class frmSetup
             OtworzRS(sql)
             maxid = Val(RS.Fields("maxid").Value.ToString)
         End If
-        LiczbaIstniejacychOfert = Math.Max(Val(txtNumerOstatniejOferty.Text), maxid)
+        NumerOstatniejOferty = Math.Max(Val(txtNumerOstatniejOferty.Text), maxid)
 
         ' Upewniam sie ze port nie jest pusty =============
         If Len(txtPort.Text) = 0 Then txtPort.Text = "0"
@@ -112,7 +112,7 @@ Public Class frmSetup
         If Len(txtNazwisko.Text) > 1 Then txtNazwisko.Text = UCase(Lewy(txtNazwisko.Text, 1)) & Prawy(txtNazwisko.Text, Len(txtNazwisko.Text) - 1)
 
         sql = "UPDATE setup SET nip='" & TekstSQL(txtNIP.Text) & "', kolorlisty1=" & TymczasoweUstawienia.KolorListyNumer1 & ",kolorlisty2=" & TymczasoweUstawienia.KolorListyNumer2 & _
-               ",ostatnia_oferta=" & LiczbaIstniejacychOfert & _
+               ",ostatnia_oferta=" & NumerOstatniejOferty & _
                ",firma='" & TekstSQL(txtFirma.Text) & "'" & _
                ",imie='" & TekstSQL(txtImie.Text) & "'" & _
                ",nazwisko='" & TekstSQL(txtNazwisko.Text) & "'" & _

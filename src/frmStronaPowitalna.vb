@@ -1,6 +1,6 @@
 Public Class frmStronaPowitalna
 
-    Private Sub cmdAnuluj_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAnuluj.Click
+    Private Sub cmdAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAnuluj.Click
         End
     End Sub
 
@@ -51,9 +51,9 @@ Public Class frmStronaPowitalna
             MsgBox("Musisz zaakceptować regulamin")
             Exit Sub
         End If
-        SciagajBazy()
+        SciagnijBazy()
     End Sub
-    Private Sub SciagajBazy()
+    Private Sub SciagnijBazy()
         PolaczzBaza()
         PublicznyCoUaktualniac = 1
         frmUaktualnianie.ShowDialog()
@@ -65,7 +65,7 @@ Public Class frmStronaPowitalna
 
     End Sub
 
-    Private Sub frmStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStronaPowitalna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mNazwaPliku As String
         mNazwaPliku = PublicznyKatalogGlowny & "/regulamin.rtf"
         Dim mZawartoscPlikuRegulaminu As String

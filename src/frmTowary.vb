@@ -134,7 +134,7 @@ Public Class frmTowary
 
     Private Sub WczytajOpisTowaru()
 
-        Dim dotarl As Array
+        Dim wiersze As Array
         Dim linia As Object
         Dim kolor As Byte
         Dim item As ListViewItem
@@ -158,10 +158,10 @@ Public Class frmTowary
             ' Each specification line is separated by '?'. A "name:value" line fills both columns,
             ' the value keeping any further colons, and a line without a colon fills only the
             ' first. A specification with no '?' shows no rows.
-            dotarl = Split(Towar.Specyfikacja, "?")
+            wiersze = Split(Towar.Specyfikacja, "?")
             If InStr(Towar.Specyfikacja, "?") > 0 Then
-                If UBound(dotarl) > 0 Then
-                    For Each linia In dotarl
+                If UBound(wiersze) > 0 Then
+                    For Each linia In wiersze
 
                         If Len(Trim(CStr(linia))) > 0 Then
                             Dziennik("Element " & CStr(linia))

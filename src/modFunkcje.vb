@@ -224,19 +224,19 @@ Module modFunkcje
             Exit Sub
         End If
 
-        Dim CenaZakupu As Double, LO As Double
+        Dim CenaZakupu As Double, Ilosc As Double
         Dim WierszeTab As String = ""
         ' Each section is the text between its BEGIN and END markers; a missing marker yields an
         ' empty section.
-        Dim CzesciListyPlac1 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART1BEGINxxx", "xxxPART1ENDxxx")
-        Dim CzesciListyPlac2 As String
-        Dim CzesciListyPlac3 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART2BEGINxxx", "xxxPART2ENDxxx")
-        Dim CzesciListyPlac4 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART3BEGINxxx", "xxxPART3ENDxxx")
-        Dim CzesciListyPlac5 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART4BEGINxxx", "xxxPART4ENDxxx")
-        Dim CzesciListyPlac6 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
+        Dim Czesc1 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART1BEGINxxx", "xxxPART1ENDxxx")
+        Dim Wiersz As String
+        Dim Czesc2 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART2BEGINxxx", "xxxPART2ENDxxx")
+        Dim Czesc3 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART3BEGINxxx", "xxxPART3ENDxxx")
+        Dim Czesc4 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART4BEGINxxx", "xxxPART4ENDxxx")
+        Dim Czesc5 As String = PobierzFragment(PublicznyPlikZamowienia, "xxxPART5BEGINxxx", "xxxPART5ENDxxx")
 
-        CzesciListyPlac1 = Replace(CzesciListyPlac1, "xxxNUMERxxx", TrimStr(PublicznyNumerOferty))
-        WierszeTab = WierszeTab & CzesciListyPlac1
+        Czesc1 = Replace(Czesc1, "xxxNUMERxxx", TrimStr(PublicznyNumerOferty))
+        WierszeTab = WierszeTab & Czesc1
 
         ' The inner join leaves out offer lines whose towar has no matching towary row.
         Dim SQL As String = "SELECT oferty_detale.*,towary.symbol AS towsymbol,towary.nazwa as townazwa FROM oferty_detale,towary WHERE towary.idtowaru=oferty_detale.towar AND oferty_detale.numer=" & TrimStr(PublicznyNumerOferty)
@@ -245,39 +245,39 @@ Module modFunkcje
 
         While RS.EOF = False
             CenaZakupu = Val(RS.Fields("cenazakupu").Value)
-            LO = Val(RS.Fields("ilosc").Value)
+            Ilosc = Val(RS.Fields("ilosc").Value)
 
             ' Each row starts again from the untouched PART2 section, so every row gets its own
             ' placeholders replaced.
-            CzesciListyPlac2 = Replace(CzesciListyPlac3, "xxxSYMBOLZDJECIExxx", RS.Fields("towsymbol").Value.ToString)
-            CzesciListyPlac2 = Replace(CzesciListyPlac2, "xxxSYMBOLxxx", RS.Fields("towsymbol").Value.ToString)
-            CzesciListyPlac2 = Replace(CzesciListyPlac2, "xxxILOSCxxx", Formatuj(LO))
-            CzesciListyPlac2 = Replace(CzesciListyPlac2, "xxxCENAxxx", Formatuj(CenaZakupu))
-            CzesciListyPlac2 = Replace(CzesciListyPlac2, "xxxWARTOSCxxx", Formatuj(LO * CenaZakupu))
-            WierszeTab = WierszeTab & CzesciListyPlac2
+            Wiersz = Replace(Czesc2, "xxxSYMBOLZDJECIExxx", RS.Fields("towsymbol").Value.ToString)
+            Wiersz = Replace(Wiersz, "xxxSYMBOLxxx", RS.Fields("towsymbol").Value.ToString)
+            Wiersz = Replace(Wiersz, "xxxILOSCxxx", Formatuj(Ilosc))
+            Wiersz = Replace(Wiersz, "xxxCENAxxx", Formatuj(CenaZakupu))
+            Wiersz = Replace(Wiersz, "xxxWARTOSCxxx", Formatuj(Ilosc * CenaZakupu))
+            WierszeTab = WierszeTab & Wiersz
 
             ' The total sums unrounded products while rows show values rounded to two places, so
             ' the printed rows need not add up to the printed total.
-            WartoscRazem = WartoscRazem + (CenaZakupu * LO)
+            WartoscRazem = WartoscRazem + (CenaZakupu * Ilosc)
             RS.MoveNext()
         End While
 
         RS.Close() : RS = Nothing
-        CzesciListyPlac5 = Replace(CzesciListyPlac5, "xxxRNETxxx", Formatuj(WartoscRazem))
+        Czesc4 = Replace(Czesc4, "xxxRNETxxx", Formatuj(WartoscRazem))
         ' Gross is net times 1.23, e.g. 100,00 gives 123,00.
-        CzesciListyPlac5 = Replace(CzesciListyPlac5, "xxxRBRUxxx", Formatuj(WartoscRazem * 1.23))
-        WierszeTab = WierszeTab & CzesciListyPlac5
+        Czesc4 = Replace(Czesc4, "xxxRBRUxxx", Formatuj(WartoscRazem * 1.23))
+        WierszeTab = WierszeTab & Czesc4
 
         Dim Zamawiajacy As String = DaneFirmy.Nazwa & "<br>"
         Zamawiajacy = Zamawiajacy & DaneFirmy.Imie & "<br>"
         Zamawiajacy = Zamawiajacy & DaneFirmy.Nazwisko & "<br>"
         Zamawiajacy = Zamawiajacy & DaneFirmy.Telefon & "<br>"
         Zamawiajacy = Zamawiajacy & DaneFirmy.Email & "<br><br>"
-        CzesciListyPlac6 = Replace(CzesciListyPlac6, "xxxZAMAWIAJACYxxx", Zamawiajacy)
+        Czesc5 = Replace(Czesc5, "xxxZAMAWIAJACYxxx", Zamawiajacy)
 
         Zamowienie.Uwagi = PL(Zamowienie.Uwagi)
-        CzesciListyPlac6 = Replace(CzesciListyPlac6, "xxxUWAGIxxx", IIf(Len(Zamowienie.Uwagi) = 0, "Brak uwag", Zamowienie.Uwagi))
-        WierszeTab = WierszeTab & CzesciListyPlac6
+        Czesc5 = Replace(Czesc5, "xxxUWAGIxxx", IIf(Len(Zamowienie.Uwagi) = 0, "Brak uwag", Zamowienie.Uwagi))
+        WierszeTab = WierszeTab & Czesc5
 
         ' WierszeTab is sent as the dane field, after email, in one form string, each value
         ' form-encoded from UTF-8, so Polish letters and the page's own "&" arrive as they are.

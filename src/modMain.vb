@@ -353,7 +353,7 @@ Module modMain
     ''' result becomes "_".
     ''' </summary>
     Function Zakoduj(Tekst As String) As String
-        Dim Teksnowy As String = ""
+        Dim TekstNowy As String = ""
         Dim Klucz As String
         Dim i, d As Integer
         Dim w As Byte
@@ -370,15 +370,15 @@ Module modMain
                 ' d picks the first or second half of the key. For "A" (65) the index is
                 ' 65-65+26+1-26 = 1, or 27 when d is 0.
                 If Int(2 * Rnd()) = 0 Then d = 26 Else d = 0
-                Teksnowy = Teksnowy + Mid(Klucz, w - 65 + 26 + 1 - d, 1)
+                TekstNowy = TekstNowy + Mid(Klucz, w - 65 + 26 + 1 - d, 1)
             Else
-                Teksnowy = Teksnowy + Mid(Tekst, i, 1)
+                TekstNowy = TekstNowy + Mid(Tekst, i, 1)
             End If
         Next
 
-        Teksnowy = Replace(Teksnowy, "@", "_")
+        TekstNowy = Replace(TekstNowy, "@", "_")
 
-        Return Teksnowy
+        Return TekstNowy
     End Function
 
     ''' <summary>

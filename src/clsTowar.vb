@@ -73,7 +73,7 @@ Public Class clsTowar
 
 
     Private Function Formatuj(ByVal Liczba) As String
-        Return Replace(Format(Liczba, "f"), ".", ".")
+        Return Format(Liczba, "f")
     End Function
 
 End Class

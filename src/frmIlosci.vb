@@ -12,7 +12,7 @@ Public Class frmIlosci
             Case 1
                 optWgNarzutu.Checked = True
                 ' Example: wholesale 80 with markup 25 gives 80 * 125 / 100 = 100.00.
-                txtCena.Text = Val(Math.Round(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100, 2))
+                txtCena.Text = Math.Round(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100, 2)
             Case 2
                 optRecznie.Checked = True
                 txtCena.Text = 0
@@ -38,7 +38,7 @@ Public Class frmIlosci
         ' CheckedChanged also fires when code sets Checked, as in Load or txtNarzut_GotFocus. Only
         ' a click on the option itself recomputes the price.
         If optWgNarzutu.Focused Then
-            txtCena.Text = Val(Math.Round(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100, 2))
+            txtCena.Text = Math.Round(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100, 2)
             IloscCena.Sposob = 1
         End If
     End Sub
@@ -66,7 +66,7 @@ Public Class frmIlosci
         ' Non-numeric markup text keeps the previous Narzut.
         If IsNumeric(txtNarzut.Text) Then IloscCena.Narzut = valPR(txtNarzut.Text)
         ' Unlike on load, this price is not rounded.
-        If optWgNarzutu.Checked Then txtCena.Text = Val(Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100)
+        If optWgNarzutu.Checked Then txtCena.Text = Towar.CenaHurtNetto * (100 + IloscCena.Narzut) / 100
     End Sub
 
     Private Sub txtCena_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCena.KeyPress

@@ -163,7 +163,7 @@ Public Class frmSetup
     Private Sub cmdZmienKolorListy1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZmienKolorListy1.Click
         If kolorDialog.ShowDialog <> DialogResult.Cancel Then
             TymczasoweUstawienia.KolorListy1 = kolorDialog.Color
-            TymczasoweUstawienia.KolorListyNumer1 = CInt(Val(TymczasoweUstawienia.KolorListy1.ToArgb))
+            TymczasoweUstawienia.KolorListyNumer1 = TymczasoweUstawienia.KolorListy1.ToArgb
         End If
         PrzekolorujListe()
     End Sub
@@ -171,7 +171,7 @@ Public Class frmSetup
     Private Sub cmdZmienKolorListy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZmienKolorListy2.Click
         If kolorDialog.ShowDialog <> DialogResult.Cancel Then
             TymczasoweUstawienia.KolorListy2 = kolorDialog.Color
-            TymczasoweUstawienia.KolorListyNumer2 = CInt(Val(TymczasoweUstawienia.KolorListy2.ToArgb))
+            TymczasoweUstawienia.KolorListyNumer2 = TymczasoweUstawienia.KolorListy2.ToArgb
         End If
         PrzekolorujListe()
     End Sub

@@ -102,9 +102,9 @@ Public Class frmTowary
             Exit Sub
         End If
         Dziennik(lvwSpis.SelectedItems(0).Text)
-        Dziennik(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString)
+        Dziennik(lvwSpis.SelectedItems(0).SubItems(1).Text)
         ' Sub-item 1 is the id column.
-        Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
+        Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text))
         Towar.CenaDetalNetto = Math.Round(Val(Replace(RS.Fields("cenasprzedazynetto").Value.ToString, ",", ".")), 2)
         Towar.CenaHurtNetto = Math.Round(Val(Replace(RS.Fields("cenazakupunetto").Value.ToString, ",", ".")), 2)
 
@@ -176,8 +176,8 @@ Public Class frmTowary
 
                                 Dziennik("dlugosc tablicy " & UBound(tab))
                                 If UBound(tab) = 1 Then
-                                    item = lvwSpecyfikacja.Items.Add(Trim(CStr(tab(0).ToString)))
-                                    item.SubItems.Add(Trim(CStr(tab(1).ToString)))
+                                    item = lvwSpecyfikacja.Items.Add(Trim(tab(0).ToString))
+                                    item.SubItems.Add(Trim(tab(1).ToString))
                                 End If
 
 
@@ -232,7 +232,7 @@ Public Class frmTowary
     End Sub
 
     Private Sub lvwSpis_DoubleClick(sender As System.Object, e As System.EventArgs) Handles lvwSpis.DoubleClick
-        Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
+        Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text))
         WpiszTowar()
         Me.Close()
 
@@ -240,7 +240,7 @@ Public Class frmTowary
 
     Private Sub lvwSpis_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles lvwSpis.KeyDown
         If e.KeyCode = Keys.Enter AndAlso lvwSpis.SelectedItems.Count > 0 Then
-            Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text.ToString))
+            Towar.IdTowaru = CInt(Val(lvwSpis.SelectedItems(0).SubItems(1).Text))
             WpiszTowar()
             Me.Close()
         End If

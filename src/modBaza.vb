@@ -70,14 +70,12 @@ Module modBaza
     ''' Results are ignored, so a column that fails to be added does not stop the remaining ones.
     ''' </summary>
     Public Sub ZmienBazeDanych()
-        Dim A As String
-
-        A = DodajPole("setup", "wersja_bazy", "INTEGER")
-        A = DodajPole("setup", "sortowanie_towarow", "INTEGER")
-        A = DodajPole("setup", "emailXRplusPL", "TEXT(50)")
-        A = DodajPole("setup", "offline", "INTEGER")
-        A = DodajPole("setup", "zdjecia", "INTEGER")
-        A = DodajPole("setup", "karty", "INTEGER")
+        DodajPole("setup", "wersja_bazy", "INTEGER")
+        DodajPole("setup", "sortowanie_towarow", "INTEGER")
+        DodajPole("setup", "emailXRplusPL", "TEXT(50)")
+        DodajPole("setup", "offline", "INTEGER")
+        DodajPole("setup", "zdjecia", "INTEGER")
+        DodajPole("setup", "karty", "INTEGER")
 
     End Sub
     Public Sub PolaczzBaza()
@@ -103,9 +101,7 @@ Module modBaza
     ''' Turns a decimal comma into a dot for SQL text, e.g. "12,5" becomes "12.5".
     ''' </summary>
     Public Function NaKropke(Co) As String
-        Dim tem As String
-        tem = Replace(Co, ",", ".")
-        Return tem
+        Return Replace(Co, ",", ".")
     End Function
 
     ''' <summary>
@@ -140,13 +136,10 @@ Module modBaza
     ''' Empty input becomes "0"; "3,75" becomes "3.75".
     ''' </summary>
     Public Function LiczbaSQL(zmienna As String) As String
-        Dim Wynik As String
         If zmienna = "" Then
             zmienna = "0"
         End If
-        Wynik = Replace(zmienna, ",", ".")
-
-        Return Wynik
+        Return Replace(zmienna, ",", ".")
     End Function
     ''' <summary>
     ''' Pads values below 10, e.g. 7 gives "07" and 12 gives "12".
@@ -164,11 +157,7 @@ Module modBaza
     ''' Str$ puts a leading space before non-negative numbers; Trim$ removes it.
     ''' </summary>
     Public Function TrimStr(Liczba) As String
-        Dim Wynik As String
-
-        Wynik = Trim$(Str$(Liczba))
-
-        Return Wynik
+        Return Trim$(Str$(Liczba))
     End Function
     Public Sub WpiszTowar()
         Dim Sql As String
@@ -194,11 +183,9 @@ Module modBaza
 
     End Sub
     Public Function valPR(zmienna) As Double
-        Dim Liczba As Double
         ' Val reads only a dot as the decimal point, so "1,5" would give 1 without this
         ' replacement.
         zmienna = Replace(zmienna, ",", ".")
-        Liczba = Val(zmienna)
-        Return Liczba
+        Return Val(zmienna)
     End Function
 End Module

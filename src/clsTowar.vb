@@ -11,8 +11,8 @@ Public Class clsTowar
 
     Public Function ObliczCeneZakupuBrutto() As Double
         ' 23% VAT on the net price: a net buy price of 100 gives 123.
-        CenaZakupuBrutto = CenaZakupuNetto * 1.23
-        Return CenaZakupuNetto * 1.23
+        CenaZakupuBrutto = CenaZakupuNetto * VATmnoznik
+        Return CenaZakupuNetto * VATmnoznik
     End Function
 
     Public Function ObliczMarze() As Double
@@ -26,8 +26,8 @@ Public Class clsTowar
     End Function
 
     Public Function ObliczCeneSprzedazyBrutto() As Double
-        CenaSprzedazyBrutto = CenaSprzedazyNetto * 1.23
-        Return CenaSprzedazyNetto * 1.23
+        CenaSprzedazyBrutto = CenaSprzedazyNetto * VATmnoznik
+        Return CenaSprzedazyNetto * VATmnoznik
     End Function
 
     Public Function FormatujCeneZakupuBrutto() As String
@@ -44,7 +44,7 @@ Public Class clsTowar
     End Function
     Public Function ObliczZyskBrutto() As Double
         ' Uses the stored ZyskNetto, so ObliczZyskNetto must run first or this returns 0.
-        ZyskBrutto = ZyskNetto * 1.23
+        ZyskBrutto = ZyskNetto * VATmnoznik
         Return ZyskBrutto
     End Function
 

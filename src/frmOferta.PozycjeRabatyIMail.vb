@@ -2,7 +2,7 @@ Imports System.Security.Cryptography
 Partial Public Class frmOferta
     Inherits System.Windows.Forms.Form
 
-    ' The discount modes kept in txtRabatNew.Tag and jakirabat; PrzekolorujPrzyciski reads them as 1 to 4.
+    ' The discount modes kept in txtRabatNew.Tag and jakirabat.
     Private Enum Rabat
         Zadnego = 1
         WgSumyCalosci = 2
@@ -57,16 +57,16 @@ Partial Public Class frmOferta
         ' gives a gross price of 123.
         If PublicznyLiczymyOdCenyNetto <> 0 Then
             CenaNettoPoRabacie = IloscCena.Cena
-            CenaBruttoPoRabacie = Zaokr(CenaNettoPoRabacie * 1.23)
+            CenaBruttoPoRabacie = Zaokr(CenaNettoPoRabacie * VATmnoznik)
         Else
             CenaBruttoPoRabacie = IloscCena.Cena
-            CenaNettoPoRabacie = Zaokr(CenaBruttoPoRabacie / 1.23)
+            CenaNettoPoRabacie = Zaokr(CenaBruttoPoRabacie / VATmnoznik)
         End If
 
         RabatNetto = CenaNettoPoRabacie - CenaNetto
 
-        CenaBrutto = Zaokr(CenaNetto * 1.23)
-        RabatBrutto = Zaokr(RabatNetto * 1.23)
+        CenaBrutto = Zaokr(CenaNetto * VATmnoznik)
+        RabatBrutto = Zaokr(RabatNetto * VATmnoznik)
         ' This is a percentage of the base price. For example, a base of 100 and an offer price of
         ' 120 give 20.
         Rabat = Zaokr(((RabatNetto / CenaNetto) * 100))
@@ -186,10 +186,10 @@ Partial Public Class frmOferta
         If PublicznyLiczymyOdCenyNetto = 1 Then
             ' Column 5 holds a net price in net mode and a gross price otherwise.
             txtCenaNetto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text)))
-            lblBrutto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text) * 1.23))
+            lblBrutto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text) * VATmnoznik))
         Else
             txtCenaBrutto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text)))
-            lblNetto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text) / 1.23))
+            lblNetto.Text = Zaokr((Val(lvwSpis.SelectedItems(0).SubItems(5).Text) / VATmnoznik))
         End If
     End Sub
 
@@ -218,7 +218,7 @@ Partial Public Class frmOferta
     Private Sub txtCenaNetto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCenaNetto.TextChanged
         If txtCenaNetto.Focused AndAlso lvwSpis.SelectedItems.Count > 0 Then
             lvwSpis.SelectedItems(0).SubItems(5).Text = txtCenaNetto.Text
-            lblBrutto.Text = Formatuj(Val(txtCenaNetto.Text) * 1.23)
+            lblBrutto.Text = Formatuj(Val(txtCenaNetto.Text) * VATmnoznik)
             PrzeliczWiersz()
             PodSumujOferte()
         End If
@@ -237,7 +237,7 @@ Partial Public Class frmOferta
     Private Sub txtCenaBrutto_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCenaBrutto.TextChanged
         If txtCenaBrutto.Focused AndAlso lvwSpis.SelectedItems.Count > 0 Then
             lvwSpis.SelectedItems(0).SubItems(5).Text = txtCenaBrutto.Text
-            lblNetto.Text = Formatuj(Val(txtCenaBrutto.Text) / 1.23)
+            lblNetto.Text = Formatuj(Val(txtCenaBrutto.Text) / VATmnoznik)
             PrzeliczWiersz()
             PodSumujOferte()
         End If
@@ -544,7 +544,7 @@ Partial Public Class frmOferta
         lblRabatNetto.Text = Formatuj(rabatKwotowy)
 
         ' The gross discount is taken from the formatted net label, not from the variable.
-        lblRabatBrutto.Text = Formatuj(Val(lblRabatNetto.Text) * 1.23)
+        lblRabatBrutto.Text = Formatuj(Val(lblRabatNetto.Text) * VATmnoznik)
         PodSumujOferte()
     End Sub
 

@@ -51,10 +51,10 @@ Partial Public Class frmOferta
     ' ----------
 
     rabat_netto = Val(RS.Fields("wartosc").Value) - Val(RS.Fields("porabacie").Value)
-    rabat_brutto = Zaokr(rabat_netto * 1.23)
+    rabat_brutto = Zaokr(rabat_netto * VATmnoznik)
 
     lblSprzedazNetto.Text = Formatuj(RS.Fields("wartosc").Value)
-    lblSprzedazBrutto.Text = Formatuj(Val(lblSprzedazNetto.Text) * 1.23)
+    lblSprzedazBrutto.Text = Formatuj(Val(lblSprzedazNetto.Text) * VATmnoznik)
 
     lblRabatNetto.Text = Formatuj(rabat_netto)
     lblRabatBrutto.Text = Formatuj(rabat_brutto)
@@ -122,16 +122,16 @@ Partial Public Class frmOferta
     cmdRabatKwotowy.BackColor = cmdWyslijSMS.BackColor
 
     Select Case Val(txtRabatNew.Tag)
-      Case 1
+      Case Rabat.Zadnego
         cmdBezRabatu.BackColor = Color.GreenYellow
         txtRabatNew.Text = Formatuj(0)
-      Case 2
+      Case Rabat.WgSumyCalosci
         cmdRabatWgSumyCalosci.BackColor = Color.GreenYellow
         txtRabatNew.Text = Formatuj(valPR(lblSprzedazNetto.Text) - valPR(lblRabatNetto.Text))
-      Case 3
+      Case Rabat.Procentowy
         cmdRabatProcentowy.BackColor = Color.GreenYellow
         txtRabatNew.Text = Formatuj(valPR(lblRabatNetto.Text) / valPR(lblSprzedazNetto.Text) * 100)
-      Case 4
+      Case Rabat.Kwotowy
         cmdRabatKwotowy.BackColor = Color.GreenYellow
         txtRabatNew.Text = Formatuj(valPR(lblRabatNetto.Text))
     End Select
@@ -161,9 +161,9 @@ Partial Public Class frmOferta
       CenaSprzedazy_Pojedyncza = Val(RS.Fields("cenasprzedazy").Value)
 
       Dim Zysk As Double = CenaSprzedazy_Pojedyncza - CenaZakupu_Pojedyncza
-      Dim CenaSprzedazyBrutto As Double = Zaokr(CenaSprzedazy_Pojedyncza * 1.23)
-      Dim CenaZakupuBrutto As Double = Zaokr(CenaZakupu_Pojedyncza * 1.23)
-      Dim zyskBrutto As Double = Zaokr(Zysk * 1.23)
+      Dim CenaSprzedazyBrutto As Double = Zaokr(CenaSprzedazy_Pojedyncza * VATmnoznik)
+      Dim CenaZakupuBrutto As Double = Zaokr(CenaZakupu_Pojedyncza * VATmnoznik)
+      Dim zyskBrutto As Double = Zaokr(Zysk * VATmnoznik)
       rabat_procentowy = Zaokr(Zysk / CenaZakupu_Pojedyncza * 100)
       Dim CenaZakupu_Suma As Double = Zaokr(CenaZakupu_Pojedyncza * ilosc)
       Dim CenaZakupuBrutto_Suma As Double = Zaokr(CenaZakupuBrutto * ilosc)
@@ -242,13 +242,13 @@ Partial Public Class frmOferta
       If PublicznyLiczymyOdCenyNetto = 1 Then
         CenaZakupu_Suma = CenaZakupu_Suma + ((valPR(PosItem.SubItems(4).Text)) * ilosc)
         CenaSprzedazy_Suma = CenaSprzedazy_Suma + ((valPR(PosItem.SubItems(5).Text)) * ilosc)
-        CenaZakupuBrutto_Suma = Zaokr(CenaZakupu_Suma * 1.23)
-        CenaSprzedazyBrutto_Suma = Zaokr(CenaSprzedazy_Suma * 1.23)
+        CenaZakupuBrutto_Suma = Zaokr(CenaZakupu_Suma * VATmnoznik)
+        CenaSprzedazyBrutto_Suma = Zaokr(CenaSprzedazy_Suma * VATmnoznik)
       Else
         CenaZakupuBrutto_Suma = CenaZakupuBrutto_Suma + ((valPR(PosItem.SubItems(4).Text)) * ilosc)
         CenaSprzedazyBrutto_Suma = CenaSprzedazyBrutto_Suma + ((valPR(PosItem.SubItems(5).Text)) * ilosc)
-        CenaZakupu_Suma = Zaokr(CenaZakupuBrutto_Suma / 1.23)
-        CenaSprzedazy_Suma = Zaokr(CenaSprzedazyBrutto_Suma / 1.23)
+        CenaZakupu_Suma = Zaokr(CenaZakupuBrutto_Suma / VATmnoznik)
+        CenaSprzedazy_Suma = Zaokr(CenaSprzedazyBrutto_Suma / VATmnoznik)
       End If
 
       ZyskNetto_Suma = CenaSprzedazy_Suma - CenaZakupu_Suma
@@ -262,7 +262,7 @@ Partial Public Class frmOferta
     End If
 
     Rabat = ZrobLiczbe(lblRabatNetto.Text)
-    Rabat_Brutto = ZrobLiczbe(Rabat * 1.23)
+    Rabat_Brutto = ZrobLiczbe(Rabat * VATmnoznik)
 
     ZyskPoRabacieNetto = ZyskNetto_Suma - Rabat
     ZyskPoRabacieBrutto = ZyskBrutto_Suma - Rabat_Brutto

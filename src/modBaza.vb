@@ -178,8 +178,8 @@ Module modBaza
         Towar.OpisSkrot = RS("opisskrocony").Value.ToString
 
         ' Gross is net times 1.23, rounded to two places, e.g. 10.99 gives 13.52.
-        Towar.CenaHurtBrutto = Math.Round(Towar.CenaHurtNetto * 1.23, 2)
-        Towar.CenaDetalBrutto = Math.Round(Towar.CenaDetalNetto * 1.23, 2)
+        Towar.CenaHurtBrutto = Math.Round(Towar.CenaHurtNetto * VATmnoznik, 2)
+        Towar.CenaDetalBrutto = Math.Round(Towar.CenaDetalNetto * VATmnoznik, 2)
 
     End Sub
     Public Function valPR(zmienna) As Double

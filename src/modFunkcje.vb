@@ -265,7 +265,7 @@ Module modFunkcje
         RS.Close() : RS = Nothing
         Czesc4 = Replace(Czesc4, "xxxRNETxxx", Formatuj(WartoscRazem))
         ' Gross is net times 1.23, e.g. 100,00 gives 123,00.
-        Czesc4 = Replace(Czesc4, "xxxRBRUxxx", Formatuj(WartoscRazem * 1.23))
+        Czesc4 = Replace(Czesc4, "xxxRBRUxxx", Formatuj(WartoscRazem * VATmnoznik))
         WierszeTab = WierszeTab & Czesc4
 
         Dim Zamawiajacy As String = DaneFirmy.Nazwa & "<br>"

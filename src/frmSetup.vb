@@ -75,7 +75,7 @@ Public Class frmSetup
         ZapiszZmianeParametrowMaila()
     End Sub
 
-    Private Sub cmaNadawcatoNazwisko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNadawcaToNazwisko.Click
+    Private Sub cmdNadawcaToNazwisko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNadawcaToNazwisko.Click
         txtNazwaNadawcy.Text = txtImie.Text & " " & txtNazwisko.Text
         ZapiszZmianeParametrowMaila()
     End Sub

@@ -335,8 +335,6 @@ Public Class frmMailing
                 Kontynuacja = True
             Catch ex As Exception
                 Kontynuacja = False
-                ' The download may finish on this thread (it does under Mono), so it is let through.
-                Application.DoEvents()
             End Try
         End While
 
